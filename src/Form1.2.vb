@@ -1,0 +1,40 @@
+Imports System.IO.File
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The number is the upper bound, so PA holds seven elements.
+    ''' </summary>
+    Dim PA(6) As Short
+    Dim PB(4) As Short
+    Dim PC(4) As Short
+    Dim DDD(10) As Byte
+
+    Private AppPath As String = My.Application.Info.DirectoryPath.ToString
+    Private SetPath As String = (My.Application.Info.DirectoryPath & "\Config.ini")
+    ''' <summary>
+    ''' Field initializers run in declaration order, so AppPath must stay above this line or this
+    ''' path starts without the program folder.
+    ''' </summary>
+    Private tmpData As String = (AppPath & "\~SaveData.tmp")
+    Private Pic3D As String = (AppPath & "\3D\")
+
+    Dim LKK As New ArrayList
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    'Form 覆寫 Dispose 以清除元件清單。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    '為 Windows Form 設計工具的必要項
+
+End Class

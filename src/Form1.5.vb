@@ -1,0 +1,482 @@
+Imports System.Text
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Public Sub tmpSaveData()
+        Dim i As Byte
+        For i = 0 To 6
+            ' 1000 marks an empty slot in the form and is stored as -1. The arrays are changed in
+            ' place, so a second call writes the same values.
+            If PA(i) = 1000 Then PA(i) = -1
+        Next i
+
+        For i = 0 To 4
+            If PB(i) = 1000 Then PB(i) = -1
+        Next i
+
+        For i = 0 To 4
+            If PC(i) = 1000 Then PC(i) = -1
+        Next i
+
+        ' 128 becomes 255 only for entries 1 to 7 and 10. DDD(0), DDD(8) and DDD(9) are written
+        ' unchanged.
+        For i = 1 To 7
+            If DDD(i) = 128 Then DDD(i) = 255
+        Next i
+        If DDD(10) = 128 Then DDD(10) = 255
+
+        FileOpen(1, tmpData, OpenMode.Binary)
+        ' Each record is 757 bytes and positions are 1-based. With A = 2 the surname starts at 91
+        ' + 1514 = 1605.
+        Dim A As Byte = BBSL
+
+        ' FilePut writes only as many bytes as the text encodes to, so the record is cleared
+        ' first. Otherwise a shorter name would keep the tail of the old one.
+        FilePut(1, My.Resources.Empty, 91 + 757 * A) ' 下面幾行為清掉相對應的空格
+        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text1.Text), 91 + 757 * A) '姓
+        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text2.Text), 96 + 757 * A) '名
+        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text3.Text), 101 + 757 * A) '字
+        ' Kana are always encoded as Shift-JIS (code page 932), whatever GameLanguage is.
+        FilePut(1, Encoding.GetEncoding(932).GetBytes(TextR1.Text), 106 + 757 * A) '姓假名
+        FilePut(1, Encoding.GetEncoding(932).GetBytes(TextR2.Text), 131 + 757 * A) '名假名
+        ' CShort and CByte throw on empty or non-numeric text, leaving the record partly written.
+        FilePut(1, CShort(Text9.Text), 144 + 757 * A) '頭像號碼
+        ' SelectedIndex is an Integer, so this writes four bytes, 146 to 149. The write at 147
+        ' must stay after it to replace the extra bytes. Every combo write and literal 255 write
+        ' below depends on the same order.
+        FilePut(1, Combo26.SelectedIndex, 146 + 757 * A)
+
+        FilePut(1, CShort(Text10.Text), 147 + 757 * A) '父親
+        FilePut(1, CShort(Text11.Text), 149 + 757 * A) '母親
+        FilePut(1, CShort(Text12.Text), 151 + 757 * A) '配偶
+        FilePut(1, Combo35.SelectedIndex, 153 + 757 * A)
+        FilePut(1, CShort(Text15.Text), 154 + 757 * A)
+
+        FilePut(1, PA(0), 156 + 757 * A) '史實1
+        FilePut(1, PA(1), 158 + 757 * A) '史實2
+        FilePut(1, CByte(Text17.Text), 160 + 757 * A)
+        FilePut(1, PA(2), 161 + 757 * A)
+
+        FilePut(1, CShort(Text16.Text), 165 + 757 * A)
+        FilePut(1, PB(0), 166 + 757 * A)
+        FilePut(1, PB(1), 168 + 757 * A)
+        FilePut(1, PB(2), 170 + 757 * A)
+        FilePut(1, PB(3), 172 + 757 * A)
+        FilePut(1, PB(4), 174 + 757 * A)
+
+        FilePut(1, PC(0), 176 + 757 * A)
+        FilePut(1, PC(1), 178 + 757 * A)
+        FilePut(1, PC(2), 180 + 757 * A)
+        FilePut(1, PC(3), 182 + 757 * A)
+        FilePut(1, PC(4), 184 + 757 * A)
+
+        FilePut(1, CByte(8), 191 + 757 * A) '預設0C,11登錄為08
+        FilePut(1, PA(6), 193 + 757 * A)
+        FilePut(1, Combo25.SelectedIndex, 198 + 757 * A)
+        FilePut(1, Combo24.SelectedIndex, 199 + 757 * A)
+        FilePut(1, Combo23.SelectedIndex, 200 + 757 * A)
+        FilePut(1, Combo22.SelectedIndex, 201 + 757 * A)
+        FilePut(1, Combo21.SelectedIndex, 202 + 757 * A)
+        FilePut(1, Combo20.SelectedIndex, 203 + 757 * A)
+
+        FilePut(1, CByte(Text4.Text), 204 + 757 * A) '兵科適正
+        FilePut(1, CByte(Text5.Text), 205 + 757 * A) '兵科適正
+        FilePut(1, CByte(Text6.Text), 206 + 757 * A) '兵科適正
+        FilePut(1, CByte(Text7.Text), 207 + 757 * A) '兵科適正
+        FilePut(1, CByte(Text8.Text), 208 + 757 * A) '兵科適正
+        FilePut(1, Combo48.SelectedIndex, 209 + 757 * A)
+        FilePut(1, Combo49.SelectedIndex, 210 + 757 * A)
+        FilePut(1, Combo50.SelectedIndex, 211 + 757 * A)
+        FilePut(1, Combo51.SelectedIndex, 212 + 757 * A)
+        FilePut(1, Combo52.SelectedIndex, 213 + 757 * A)
+
+        ' Index 12 is the empty choice and is stored as 255.
+        If Combo36.SelectedIndex = 12 Then FilePut(1, 255, 214 + 757 * A) Else FilePut(1, Combo36.SelectedIndex, 214 + 757 * A)
+        ' Index 100 is stored as 255.
+        If Combo1.SelectedIndex = 100 Then FilePut(1, 255, 215 + 757 * A) Else FilePut(1, Combo1.SelectedIndex, 215 + 757 * A)
+
+        FilePut(1, Combo2.SelectedIndex, 216 + 757 * A)
+        FilePut(1, Combo3.SelectedIndex, 217 + 757 * A)
+        FilePut(1, Combo4.SelectedIndex, 218 + 757 * A)
+        FilePut(1, Combo5.SelectedIndex, 219 + 757 * A)
+        FilePut(1, Combo6.SelectedIndex, 220 + 757 * A)
+        FilePut(1, Combo18.SelectedIndex, 221 + 757 * A)
+        FilePut(1, Combo19.SelectedIndex, 222 + 757 * A)
+        FilePut(1, Combo17.SelectedIndex, 223 + 757 * A)
+        FilePut(1, Combo7.SelectedIndex, 224 + 757 * A)
+        FilePut(1, Combo8.SelectedIndex, 225 + 757 * A)
+
+        FilePut(1, DDD(0), 226 + 757 * A)
+        FilePut(1, DDD(1), 227 + 757 * A)
+        FilePut(1, DDD(2), 228 + 757 * A)
+        FilePut(1, DDD(3), 229 + 757 * A)
+        FilePut(1, DDD(4), 230 + 757 * A)
+        FilePut(1, DDD(5), 231 + 757 * A)
+        FilePut(1, DDD(6), 232 + 757 * A)
+        FilePut(1, DDD(7), 233 + 757 * A)
+        FilePut(1, DDD(10), 234 + 757 * A)
+
+        ' Index 6 is stored as 255. The four-byte Integer written at 236 is cut back to one byte
+        ' by the writes at 237, 238 and 239 that follow.
+        If Combo28.SelectedIndex = 6 Then FilePut(1, 255, 236 + 757 * A) Else FilePut(1, Combo28.SelectedIndex, 236 + 757 * A)
+        If Combo27.SelectedIndex = 6 Then FilePut(1, 255, 237 + 757 * A) Else FilePut(1, Combo27.SelectedIndex, 237 + 757 * A)
+
+        FilePut(1, CByte(Text13.Text), 238 + 757 * A)
+        Dim selectItem As Byte
+        ' Flags fill bits 3 to 7, and bits 0 to 2 are always written as zero. Check1 and Check3
+        ' give 8 + 32 = 40.
+        If Check1.Checked = True Then selectItem = selectItem + 8
+        If Check2.Checked = True Then selectItem = selectItem + 16
+        If Check3.Checked = True Then selectItem = selectItem + 32
+        If Check4.Checked = True Then selectItem = selectItem + 64
+        If Check5.Checked = True Then selectItem = selectItem + 128
+        FilePut(1, selectItem, 239 + 757 * A)
+
+        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text14.Text), 243 + 757 * A) 'Profile
+
+        FilePut(1, PA(3), 826 + 757 * A) '史實3
+        FilePut(1, PA(4), 828 + 757 * A) '史實4
+        FilePut(1, PA(5), 830 + 757 * A) '史實5
+        FileClose(1)
+    End Sub
+
+    Private Sub 刪除新武將ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 刪除新武將ToolStripMenuItem.Click
+        FileOpen(1, tmpData, OpenMode.Binary)
+        ' A row must be selected. Otherwise SelectedIndex is -1 and CByte throws.
+        BBS = CByte(ListBox1.SelectedIndex)
+
+        ' Only the working copy tmpData changes. The game file is replaced when the records are
+        ' saved.
+        FilePut(1, My.Resources.Empty, 91 + 757 * BBS) '初始化data
+
+        FileClose(1)
+        ListBox1.Items(BBS) = "(No Data)"
+    End Sub
+
+    Private Sub 儲存登錄武將ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 儲存登錄武將ToolStripMenuItem.Click
+        ' The form is written into tmpData first, so the copy below carries the current edits.
+        tmpSaveData()
+        Dim bakfile As String
+        bakfile = OpenFile1.FileName & ".bak"
+        ' The current file is copied to .bak before the working copy overwrites it, so the backup
+        ' holds the last saved state.
+        FileCopy(OpenFile1.FileName, bakfile)
+        FileCopy(tmpData, OpenFile1.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Only one face list is usable at a time. The add-on list is turned back on only by
+    ''' AddonPicShow.
+    ''' </summary>
+    Private Sub Option1_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Option1.CheckedChanged
+        PicNormal.Enabled = True
+        PicOld.Enabled = False
+        PicNew.Enabled = False
+        PicAdd.Enabled = False
+    End Sub
+
+    Private Sub Option2_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Option2.CheckedChanged
+        PicNormal.Enabled = False
+        PicOld.Enabled = True
+        PicNew.Enabled = False
+        PicAdd.Enabled = False
+    End Sub
+
+    Private Sub Option3_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Option3.CheckedChanged
+        PicOld.Enabled = False
+        PicNormal.Enabled = False
+        PicNew.Enabled = True
+        PicAdd.Enabled = False
+    End Sub
+
+    Private Sub PicNormal_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PicNormal.SelectedIndexChanged
+        BMPShow(PicNormal.SelectedIndex)
+        頭像編號 = PicNormal.SelectedIndex
+    End Sub
+
+    Private Sub PicOld_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PicOld.SelectedIndexChanged
+        ' Old faces are numbered from 1000 in the same face archive, and new ones from 2000.
+        BMPShow(PicOld.SelectedIndex + 1000)
+        頭像編號 = PicOld.SelectedIndex + 1000
+    End Sub
+
+    Private Sub PicNew_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PicNew.SelectedIndexChanged
+        BMPShow(PicNew.SelectedIndex + 2000)
+        頭像編號 = PicNew.SelectedIndex + 2000
+    End Sub
+
+    Private Sub PicAdd_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PicAdd.SelectedIndexChanged
+        If System.IO.File.Exists(FceAddonPath) Then
+            FileOpen(1, FceAddonPath, OpenMode.Binary)
+            Dim TotalPicNum As Integer
+
+            FileGet(1, TotalPicNum, 13)
+            Dim PicTypeOrder As Byte
+            FileGet(1, PicTypeOrder, 20 + PicAdd.SelectedIndex * 4 + 3)
+
+            Dim PosBigIndex, TotalSize As Integer
+            Dim PosSmallIndex, PostotalSize As Integer
+            PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicAdd.SelectedIndex * 4 * 2
+            PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicAdd.SelectedIndex) * 4 * 2
+
+            FileGet(1, TotalSize, PosBigIndex + 4) '853 PublicFilePos
+            FileGet(1, PostotalSize, PosSmallIndex + 4) '853 PublicFilePos
+
+            If TotalSize = 0 Then
+                PictureBox1.Image = Nothing
+                PictureBox2.Image = Nothing
+                FileClose(1)
+            Else
+                Dim PosFilePos As Integer
+                Dim PData() As Byte
+
+                Dim PosFilePoss As Integer
+                Dim PDatas() As Byte
+                '舊服之大圖
+                FileGet(1, PosFilePos, PosBigIndex + 0) '25 PublicFilePos
+                ReDim PData(TotalSize - 24 - 1)
+                FileGet(1, PData, PosFilePos + 24 + 1)
+                Dim tmpbigHead As New System.IO.MemoryStream(My.Resources.San11BMPL)
+                Dim tmpbigHead2 As New System.IO.MemoryStream(PData)
+                Dim tmpbigHead3 As New System.IO.MemoryStream
+                tmpbigHead.WriteTo(tmpbigHead3)
+                tmpbigHead2.WriteTo(tmpbigHead3)
+                PictureBox2.Image = Image.FromStream(tmpbigHead3)
+
+                '舊服之小圖
+                FileGet(1, PosFilePoss, PosSmallIndex + 0) '25 PublicFilePos
+                ReDim PDatas(PostotalSize - 24 - 1)
+                FileGet(1, PDatas, PosFilePoss + 24 + 1)
+                Dim tmpbigHead5 As New System.IO.MemoryStream(My.Resources.San11BMPS)
+                Dim tmpbigHead6 As New System.IO.MemoryStream(PDatas)
+                Dim tmpbigHead7 As New System.IO.MemoryStream
+                tmpbigHead5.WriteTo(tmpbigHead7)
+                tmpbigHead6.WriteTo(tmpbigHead7)
+                PictureBox1.Image = Image.FromStream(tmpbigHead7)
+
+                FileClose(1)
+            End If
+            頭像編號 = CShort(PicAdd.SelectedItem.ToString())
+
+
+            ' File 1 must already be closed here, because changing ComboBox5 runs Super, which
+            ' opens file number 1 again.
+            ComboBox5.SelectedIndex = PicTypeOrder
+        Else
+            PictureBox1.Image = Nothing
+            PictureBox2.Image = Nothing
+            PictureBox3.Image = Nothing
+            Dim mb As Microsoft.VisualBasic.MsgBoxResult
+            mb = MsgBox("圖檔讀取錯誤", MsgBoxStyle.Critical)
+        End If
+    End Sub
+
+    Public Sub Super()
+        Dim PosData() As Byte
+        ' This buffer holds 1,048,576 bytes. The stride of 1,048,600 below is 24 larger than this
+        ' read.
+        ReDim PosData(1024 - 1 + 1024 * 1024 - 1024)
+        If PK = 1 Then
+            FileOpen(1, Res, OpenMode.Binary)
+            ' With PK = 1 and ComboBox5 index 2, reading starts at 123308201 + 2097200 =
+            ' 125405401.
+            FileGet(1, PosData, 123308201 + 1048600 * ComboBox5.SelectedIndex, , )
+
+        Else
+            FileOpen(1, Res, OpenMode.Binary)
+            FileGet(1, PosData, 107481217 + 1048600 * ComboBox5.SelectedIndex, , )
+        End If
+
+
+        Dim superData As New System.IO.MemoryStream(My.Resources.San11Super)
+        Dim tmpData2 As New System.IO.MemoryStream(PosData)
+        Dim tmpData3 As New System.IO.MemoryStream
+
+        superData.WriteTo(tmpData3)
+        tmpData2.WriteTo(tmpData3)
+        PictureBox3.Image = Image.FromStream(tmpData3)
+        FileClose(1)
+    End Sub
+
+    Public Sub BMPShow(ByVal PicIndex As Integer)
+        Dim FCEPath As String
+        FCEPath = Path & "\Media\face\san11face00.fce"
+        If System.IO.File.Exists(FCEPath) Then
+            FileOpen(1, FCEPath, OpenMode.Binary)
+            Dim TotalPicNum, TotalSize, PostotalSize, PosBigIndex, PosSmallIndex As Integer
+            FileGet(1, TotalPicNum, 13)
+            Dim PicTypeOrder As Byte
+            ' This is the third byte of the face's 4-byte entry, counted from position 21. It
+            ' selects the ComboBox5 item.
+            FileGet(1, PicTypeOrder, 20 + PicIndex * 4 + 3)
+            ' An index table of 8-byte position and size pairs follows the 4-byte type table of
+            ' TotalPicNum entries. The large image uses pair i and the small image uses pair
+            ' TotalPicNum + 2*i. With 100 faces and i = 3, the large pair is at 445 with its size
+            ' read from 449, and the small pair is at 1269.
+            PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicIndex * 4 * 2
+            PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicIndex) * 4 * 2
+            FileGet(1, TotalSize, PosBigIndex + 4)
+            FileGet(1, PostotalSize, PosSmallIndex + 4)
+            ' A zero size means the slot holds no image. Both previews are cleared and ComboBox5
+            ' is still updated.
+            If TotalSize = 0 Then
+                PictureBox1.Image = Nothing
+                PictureBox2.Image = Nothing
+                FileClose(1)
+            Else
+                Dim PosFilePos, PosFilePoss As Integer
+                Dim PData() As Byte
+                Dim PDatas() As Byte
+                '舊服之大圖
+                FileGet(1, PosFilePos, PosBigIndex + 0)
+                ' The stored size counts a 24-byte header, which is skipped on read. The pixel
+                ' bytes are appended to the San11BMPL header resource so Image.FromStream can
+                ' decode them.
+                ReDim PData(TotalSize - 24 - 1)
+                FileGet(1, PData, PosFilePos + 24 + 1)
+                Dim tmpbigHead As New System.IO.MemoryStream(My.Resources.San11BMPL)
+                Dim tmpbigHead2 As New System.IO.MemoryStream(PData)
+                Dim tmpbigHead3 As New System.IO.MemoryStream
+                tmpbigHead.WriteTo(tmpbigHead3)
+                tmpbigHead2.WriteTo(tmpbigHead3)
+                PictureBox2.Image = Image.FromStream(tmpbigHead3)
+
+                '舊服之小圖
+                FileGet(1, PosFilePoss, PosSmallIndex + 0) '25 PublicFilePos
+                ReDim PDatas(PostotalSize - 24 - 1)
+                FileGet(1, PDatas, PosFilePoss + 24 + 1)
+                Dim tmpbigHead5 As New System.IO.MemoryStream(My.Resources.San11BMPS)
+                Dim tmpbigHead6 As New System.IO.MemoryStream(PDatas)
+                Dim tmpbigHead7 As New System.IO.MemoryStream
+                tmpbigHead5.WriteTo(tmpbigHead7)
+                tmpbigHead6.WriteTo(tmpbigHead7)
+                PictureBox1.Image = Image.FromStream(tmpbigHead7)
+                FileClose(1)
+            End If
+
+            ComboBox5.SelectedIndex = PicTypeOrder
+        Else
+            PictureBox1.Image = Nothing
+            PictureBox2.Image = Nothing
+            PictureBox3.Image = Nothing
+            Dim mb As Microsoft.VisualBasic.MsgBoxResult
+            mb = MsgBox("圖檔讀取錯誤", MsgBoxStyle.Critical)
+        End If
+    End Sub
+
+    Public Sub AddonPicShow()
+        Dim test As String = ""
+        ' This local hides the form's Path field. It holds the archive that matched.
+        Dim Path As String = ""
+        Dim PicIndex As Integer
+        For Each fceName As String In My.Computer.FileSystem.GetFiles(FceAddonDir, FileIO.SearchOption.SearchAllSubDirectories, "*.fce")
+            Dim fName = My.Computer.FileSystem.GetName(fceName)
+            Dim tmpFce As String
+            tmpFce = FceAddonDir & fName
+            If System.IO.File.Exists(tmpFce) Then
+                FileOpen(1, tmpFce, OpenMode.Binary)
+                Dim baseNum, TotalPicNum As Integer
+                ' Position 9 holds the first face number in this archive, and position 13 holds
+                ' the face count.
+                FileGet(1, baseNum, 9)
+                FileGet(1, TotalPicNum, 13)
+                For i As Integer = 0 To TotalPicNum - 1
+                    If Text9.Text = (baseNum + i) Then
+                        test = "Y"
+                        Path = tmpFce
+                        FceAddonPath = tmpFce
+                        PicIndex = CInt(i)
+                        PicAdd.Items.Clear()
+                        For j As Integer = 0 To TotalPicNum - 1
+                            PicAdd.Items.Add(baseNum + j)
+                        Next j
+                        AddonList.Text = fName
+                        ' Closed before PicAdd.SelectedIndex is set, because that fires
+                        ' PicAdd_SelectedIndexChanged, which reopens file number 1.
+                        FileClose(1)
+                        Option1.Checked = False
+                        Option2.Checked = False
+                        Option3.Checked = False
+                        PicOld.Enabled = False
+                        PicNormal.Enabled = False
+                        PicNew.Enabled = False
+                        PicAdd.Enabled = True
+                        PicAdd.SelectedIndex = PicIndex
+                    End If
+                Next i
+                PictureBox1.Image = Nothing
+                PictureBox2.Image = Nothing
+                PictureBox3.Image = Nothing
+
+                FileClose(1)
+            End If
+        Next
+
+        ' The loop above clears all three pictures after each archive it scans, so the match is
+        ' drawn again here. If several archives hold the number, the last one scanned wins.
+        If test = "Y" Then
+            FileOpen(1, Path, OpenMode.Binary)
+            Dim TotalPicNum As Integer
+
+            FileGet(1, TotalPicNum, 13)
+            Dim PicTypeOrder As Byte
+            FileGet(1, PicTypeOrder, 20 + PicIndex * 4 + 3)
+
+            Dim PosBigIndex, TotalSize As Integer
+            Dim PosSmallIndex, PostotalSize As Integer
+            PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicIndex * 4 * 2
+            PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicIndex) * 4 * 2
+
+            FileGet(1, TotalSize, PosBigIndex + 4) '853 PublicFilePos
+            FileGet(1, PostotalSize, PosSmallIndex + 4) '853 PublicFilePos
+
+            If TotalSize = 0 Then
+                PictureBox1.Image = Nothing
+                PictureBox2.Image = Nothing
+                FileClose(1)
+            Else
+                Dim PosFilePos As Integer
+                Dim PData() As Byte
+
+                Dim PosFilePoss As Integer
+                Dim PDatas() As Byte
+                '舊服之大圖
+                FileGet(1, PosFilePos, PosBigIndex + 0) '25 PublicFilePos
+                ReDim PData(TotalSize - 24 - 1)
+                FileGet(1, PData, PosFilePos + 24 + 1)
+                Dim tmpbigHead As New System.IO.MemoryStream(My.Resources.San11BMPL)
+                Dim tmpbigHead2 As New System.IO.MemoryStream(PData)
+                Dim tmpbigHead3 As New System.IO.MemoryStream
+                tmpbigHead.WriteTo(tmpbigHead3)
+                tmpbigHead2.WriteTo(tmpbigHead3)
+                PictureBox2.Image = Image.FromStream(tmpbigHead3)
+
+                '舊服之小圖
+                FileGet(1, PosFilePoss, PosSmallIndex + 0) '25 PublicFilePos
+                ReDim PDatas(PostotalSize - 24 - 1)
+                FileGet(1, PDatas, PosFilePoss + 24 + 1)
+                Dim tmpbigHead5 As New System.IO.MemoryStream(My.Resources.San11BMPS)
+                Dim tmpbigHead6 As New System.IO.MemoryStream(PDatas)
+                Dim tmpbigHead7 As New System.IO.MemoryStream
+                tmpbigHead5.WriteTo(tmpbigHead7)
+                tmpbigHead6.WriteTo(tmpbigHead7)
+                PictureBox1.Image = Image.FromStream(tmpbigHead7)
+
+
+
+                FileClose(1)
+            End If
+            ' Super may run twice, once from the ComboBox5 change event and once on the next line.
+            ComboBox5.SelectedIndex = PicTypeOrder
+            Super()
+        End If
+
+    End Sub
+
+
+    Private Sub ComboBox5_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ComboBox5.SelectedIndexChanged
+        Super()
+    End Sub
+
+End Class
