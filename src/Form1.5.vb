@@ -141,6 +141,168 @@ Partial Public Class Form1
         FileClose(1)
     End Sub
 
+    ''' <summary>
+    ''' Reads record BBSL of tmpData into the form, position by position as tmpSaveData writes it.
+    ''' </summary>
+    Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListBox1.SelectedIndexChanged
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
+        BBSL = CByte(ListBox1.SelectedIndex)
+        Dim i As Byte
+
+        FileOpen(1, tmpData, OpenMode.Binary)
+        Text1.Text = 讀取文字(91, 5, GameLanguage) '姓
+        Text2.Text = 讀取文字(96, 5, GameLanguage) '名
+        Text3.Text = 讀取文字(101, 5, GameLanguage) '字
+        TextR1.Text = 讀取文字(106, 25, 932) '姓假名
+        TextR2.Text = 讀取文字(131, 13, 932) '名假名
+        Text9.Text = 讀取數值(144) '頭像號碼
+        Combo26.SelectedIndex = 讀取位元組(146)
+        Text10.Text = 讀取數值(147) '父親
+        Text11.Text = 讀取數值(149) '母親
+        Text12.Text = 讀取數值(151) '配偶
+        Combo35.SelectedIndex = 讀取位元組(153)
+        Text15.Text = 讀取數值(154)
+        PA(0) = 讀取數值(156) '史實1
+        PA(1) = 讀取數值(158) '史實2
+        Text17.Text = 讀取位元組(160)
+        PA(2) = 讀取數值(161)
+        Text16.Text = 讀取位元組(165)
+        For i = 0 To 4
+            PB(i) = 讀取數值(166 + 2 * i)
+            PC(i) = 讀取數值(176 + 2 * i)
+        Next i
+        PA(6) = 讀取數值(193)
+        Combo25.SelectedIndex = 讀取位元組(198)
+        Combo24.SelectedIndex = 讀取位元組(199)
+        Combo23.SelectedIndex = 讀取位元組(200)
+        Combo22.SelectedIndex = 讀取位元組(201)
+        Combo21.SelectedIndex = 讀取位元組(202)
+        Combo20.SelectedIndex = 讀取位元組(203)
+        Text4.Text = 讀取位元組(204) '兵科適正
+        Text5.Text = 讀取位元組(205)
+        Text6.Text = 讀取位元組(206)
+        Text7.Text = 讀取位元組(207)
+        Text8.Text = 讀取位元組(208)
+        Combo48.SelectedIndex = 讀取位元組(209)
+        Combo49.SelectedIndex = 讀取位元組(210)
+        Combo50.SelectedIndex = 讀取位元組(211)
+        Combo51.SelectedIndex = 讀取位元組(212)
+        Combo52.SelectedIndex = 讀取位元組(213)
+        ' 255 is stored for the last item of these combos, their empty choice.
+        If 讀取位元組(214) = 255 Then Combo36.SelectedIndex = 12 Else Combo36.SelectedIndex = 讀取位元組(214)
+        If 讀取位元組(215) = 255 Then Combo1.SelectedIndex = 100 Else Combo1.SelectedIndex = 讀取位元組(215)
+        Combo2.SelectedIndex = 讀取位元組(216)
+        Combo3.SelectedIndex = 讀取位元組(217)
+        Combo4.SelectedIndex = 讀取位元組(218)
+        Combo5.SelectedIndex = 讀取位元組(219)
+        Combo6.SelectedIndex = 讀取位元組(220)
+        Combo18.SelectedIndex = 讀取位元組(221)
+        Combo19.SelectedIndex = 讀取位元組(222)
+        Combo17.SelectedIndex = 讀取位元組(223)
+        Combo7.SelectedIndex = 讀取位元組(224)
+        Combo8.SelectedIndex = 讀取位元組(225)
+        For i = 0 To 7
+            DDD(i) = 讀取位元組(226 + i)
+        Next i
+        DDD(10) = 讀取位元組(234)
+        If 讀取位元組(236) = 255 Then Combo28.SelectedIndex = 6 Else Combo28.SelectedIndex = 讀取位元組(236)
+        If 讀取位元組(237) = 255 Then Combo27.SelectedIndex = 6 Else Combo27.SelectedIndex = 讀取位元組(237)
+        Text13.Text = 讀取位元組(238)
+        Dim selectItem As Byte = 讀取位元組(239)
+        Check1.Checked = (selectItem And 8) <> 0
+        Check2.Checked = (selectItem And 16) <> 0
+        Check3.Checked = (selectItem And 32) <> 0
+        Check4.Checked = (selectItem And 64) <> 0
+        Check5.Checked = (selectItem And 128) <> 0
+        Text14.Text = 讀取文字(243, 583, GameLanguage) 'Profile
+        PA(3) = 讀取數值(826) '史實3
+        PA(4) = 讀取數值(828) '史實4
+        PA(5) = 讀取數值(830) '史實5
+        FileClose(1)
+
+        ' The empty markers that tmpSaveData stores, -1 and 255, are 1000 and 128 in the form.
+        For i = 0 To 6
+            If PA(i) = -1 Then PA(i) = 1000
+        Next i
+        For i = 0 To 4
+            If PB(i) = -1 Then PB(i) = 1000
+            If PC(i) = -1 Then PC(i) = 1000
+        Next i
+        For i = 1 To 7
+            If DDD(i) = 255 Then DDD(i) = 128
+        Next i
+        If DDD(10) = 255 Then DDD(10) = 128
+
+        LabelA.Text = Combo30.Items(PA(0))
+        LabelB.Text = Combo30.Items(PA(1))
+        LabelC.Text = Combo30.Items(PA(2))
+        LabelD.Text = Combo30.Items(PA(3))
+        LabelE.Text = Combo30.Items(PA(4))
+        LabelF.Text = Combo30.Items(PA(5))
+        LabelG.Text = Combo30.Items(PA(6))
+        LabelRB1.Text = Combo30.Items(PB(0))
+        LabelRB2.Text = Combo30.Items(PB(1))
+        LabelRB3.Text = Combo30.Items(PB(2))
+        LabelRB4.Text = Combo30.Items(PB(3))
+        LabelRB5.Text = Combo30.Items(PB(4))
+        LabelRH1.Text = Combo30.Items(PC(0))
+        LabelRH2.Text = Combo30.Items(PC(1))
+        LabelRH3.Text = Combo30.Items(PC(2))
+        LabelRH4.Text = Combo30.Items(PC(3))
+        LabelRH5.Text = Combo30.Items(PC(4))
+        L3D1.Text = Combo9.Items(DDD(1))
+        L3D2.Text = Combo9.Items(DDD(2))
+        L3D3.Text = Combo9.Items(DDD(3))
+        L3D4.Text = Combo9.Items(DDD(4))
+        L3D5.Text = Combo9.Items(DDD(5))
+        L3D6.Text = Combo9.Items(DDD(6))
+        L3D7.Text = Combo9.Items(DDD(7))
+        L3D8.Text = Combo9.Items(DDD(10))
+        Combo16.SelectedIndex = DDD(0) '骨架
+        Label46.Text = Val(Text4.Text) + Val(Text5.Text) + Val(Text6.Text) + Val(Text7.Text) + Val(Text8.Text)
+        ' The shared editors are hidden again, as Form1_Load leaves them.
+        Combo30.Visible = False
+        Combo9.Visible = False
+
+        ' Portraits from 2200 on are in the add-on archives.
+        If Text9.Text < 2200 Then
+            頭像編號 = Text9.Text
+            BMPShow(Text9.Text)
+        Else
+            AddonPicShow()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads text at a 1-based position of record BBSL in file 1, up to the first zero byte.
+    ''' </summary>
+    Private Function 讀取文字(ByVal 位置 As Integer, ByVal 長度 As Integer, ByVal 字碼頁 As Integer) As String
+        Dim B(長度 - 1) As Byte
+        FileGet(1, B, 位置 + 757 * BBSL)
+        Dim N As Integer = Array.IndexOf(B, CByte(0))
+        If N < 0 Then N = 長度
+        Return Encoding.GetEncoding(字碼頁).GetString(B, 0, N)
+    End Function
+
+    Private Function 讀取數值(ByVal 位置 As Integer) As Short
+        FileGet(1, 讀取數值, 位置 + 757 * BBSL)
+    End Function
+
+    Private Function 讀取位元組(ByVal 位置 As Integer) As Byte
+        FileGet(1, 讀取位元組, 位置 + 757 * BBSL)
+    End Function
+
+    Private Sub Combo16_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Combo16.SelectedIndexChanged
+        DDD(0) = Combo16.SelectedIndex
+    End Sub
+
+    ''' <summary>
+    ''' A right-click picks the record under the pointer, so the context menu acts on it.
+    ''' </summary>
+    Private Sub ListBox1_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles ListBox1.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Right Then ListBox1.SelectedIndex = ListBox1.IndexFromPoint(e.Location)
+    End Sub
+
     Private Sub 刪除新武將ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 刪除新武將ToolStripMenuItem.Click
         FileOpen(1, tmpData, OpenMode.Binary)
         ' A row must be selected. Otherwise SelectedIndex is -1 and CByte throws.
@@ -152,6 +314,8 @@ Partial Public Class Form1
 
         FileClose(1)
         ListBox1.Items(BBS) = "(No Data)"
+        ' Mono does not raise SelectedIndexChanged when the selected item's text changes, as Windows does.
+        ListBox1_SelectedIndexChanged(ListBox1, EventArgs.Empty)
     End Sub
 
     Private Sub 儲存登錄武將ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 儲存登錄武將ToolStripMenuItem.Click
