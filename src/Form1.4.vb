@@ -355,7 +355,7 @@ Partial Public Class Form1
             Case L3DA.Top
                 L3DA.Text = Combo9.SelectedItem
                 If Combo9.SelectedIndex < 128 Then
-                    Image1.Image = Image.FromFile(Pic3D & Combo9.SelectedIndex & ".jpg")
+                    Image1.Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(Pic3D & Combo9.SelectedIndex & ".jpg")))
                 Else
                     Image1.Image = Nothing
                 End If

@@ -11,6 +11,8 @@ Public Class SettingsTests
             Assert.False(f.PK版ToolStripMenuItem.Checked)
             Assert.Equal(5, f.SSTab1.TabPages.Count)
             ' Path is the game folder: the face and, without PK, san11res.bin's critical-hit image.
+            Directory.CreateDirectory(System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "KOEI", "San11", "FaceData"))
+            Load(f, NewMakeData(NewFolder()))
             f.Option1.Checked = True
             f.PicNormal.SelectedIndex = 432
             Assert.Equal(FaceColour(432, False), Centre(f.PictureBox2.Image))
