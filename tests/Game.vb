@@ -70,7 +70,7 @@ Module Game
     ''' <summary>
     ''' A game folder: Media\face\san11face00.fce holding faces 0-2199 of which the given ones have
     ''' pictures, with their critical-hit index; Media\san11pkres.bin and san11res.bin with
-    ''' critical-hit image k filled with grey k*3 (PK) or k*3+1.
+    ''' critical-hit image k's middle row grey k*3 (PK) or k*3+1.
     ''' </summary>
     Public Function NewGame(faces As IDictionary(Of Integer, Byte)) As String
         Dim g As String = NewFolder()
@@ -84,13 +84,15 @@ Module Game
     Private Sub WriteCrits(file As String, offset As Long, shade As Integer)
         Using s As New FileStream(file, FileMode.Create)
             For k As Integer = 0 To 61
-                s.Position = offset + CritStride * k
-                Dim px(1048575) As Byte
+                ' the middle row only, so that the file stays sparse
+                s.Position = offset + CritStride * k + 256 * 2048
+                Dim px(2047) As Byte
                 For i As Integer = 0 To px.Length - 1
                     px(i) = If(i Mod 4 = 3, CByte(255), CByte(k * 3 + shade))
                 Next
                 s.Write(px, 0, px.Length)
             Next
+            s.SetLength(offset + CritStride * 62)
         End Using
     End Sub
 
