@@ -493,16 +493,18 @@ Partial Public Class Form1
         AddonList.DropDownItems.Clear()
 
         Dim sFile, sAdd As String
-        For Each sFile In My.Computer.FileSystem.GetFiles( _
-            FceAddonDir, FileIO.SearchOption.SearchAllSubDirectories, "*.fce")
-            sAdd = My.Computer.FileSystem.GetName(sFile)
-            ' The search covers subfolders, but a name is listed only if a file of that name
-            ' exists directly in FceAddonDir. A subfolder file sharing such a name is listed
-            ' again.
-            If System.IO.File.Exists(FceAddonDir & sAdd) Then
-                AddonList.DropDownItems.Add(sAdd)
-            End If
-        Next
+        ' A missing add-on folder, or none before an edition is chosen, leaves the list empty.
+        If My.Computer.FileSystem.DirectoryExists(FceAddonDir) Then
+            For Each sFile In My.Computer.FileSystem.GetFiles( _
+                FceAddonDir, FileIO.SearchOption.SearchTopLevelOnly, "*.fce")
+                sAdd = My.Computer.FileSystem.GetName(sFile)
+                ' Only the archives directly in FceAddonDir are listed, as a pick opens
+                ' FceAddonDir & name.
+                If System.IO.File.Exists(FceAddonDir & sAdd) Then
+                    AddonList.DropDownItems.Add(sAdd)
+                End If
+            Next
+        End If
     End Sub
     ''' <summary>
     ''' Picking an add-on pack turns off the three built-in portrait sets, so only the pack list

@@ -27,118 +27,122 @@ Partial Public Class Form1
         If DDD(10) = 128 Then DDD(10) = 255
 
         FileOpen(1, tmpData, OpenMode.Binary)
-        ' Each record is 757 bytes and positions are 1-based. With A = 2 the surname starts at 91
-        ' + 1514 = 1605.
-        Dim A As Byte = BBSL
+        Try
+            ' Each record is 757 bytes and positions are 1-based. With A = 2 the surname starts at 91
+            ' + 1514 = 1605.
+            Dim A As Byte = BBSL
 
-        ' FilePut writes only as many bytes as the text encodes to, so the record is cleared
-        ' first. Otherwise a shorter name would keep the tail of the old one.
-        FilePut(1, My.Resources.Empty, 91 + 757 * A) ' 下面幾行為清掉相對應的空格
-        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text1.Text), 91 + 757 * A) '姓
-        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text2.Text), 96 + 757 * A) '名
-        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text3.Text), 101 + 757 * A) '字
-        ' Kana are always encoded as Shift-JIS (code page 932), whatever GameLanguage is.
-        FilePut(1, Encoding.GetEncoding(932).GetBytes(TextR1.Text), 106 + 757 * A) '姓假名
-        FilePut(1, Encoding.GetEncoding(932).GetBytes(TextR2.Text), 131 + 757 * A) '名假名
-        ' CShort and CByte throw on empty or non-numeric text, leaving the record partly written.
-        FilePut(1, CShort(Text9.Text), 144 + 757 * A) '頭像號碼
-        ' SelectedIndex is an Integer, so this writes four bytes, 146 to 149. The write at 147
-        ' must stay after it to replace the extra bytes. Every combo write and literal 255 write
-        ' below depends on the same order.
-        FilePut(1, Combo26.SelectedIndex, 146 + 757 * A)
+            ' FilePut writes only as many bytes as the text encodes to, so the record is cleared
+            ' first. Otherwise a shorter name would keep the tail of the old one.
+            FilePut(1, My.Resources.Empty, 91 + 757 * A) ' 下面幾行為清掉相對應的空格
+            FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text1.Text), 91 + 757 * A) '姓
+            FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text2.Text), 96 + 757 * A) '名
+            FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text3.Text), 101 + 757 * A) '字
+            ' Kana are always encoded as Shift-JIS (code page 932), whatever GameLanguage is.
+            FilePut(1, Encoding.GetEncoding(932).GetBytes(TextR1.Text), 106 + 757 * A) '姓假名
+            FilePut(1, Encoding.GetEncoding(932).GetBytes(TextR2.Text), 131 + 757 * A) '名假名
+            ' CShort and CByte throw on empty or non-numeric text, leaving the record partly written;
+            ' Finally still closes file 1.
+            FilePut(1, CShort(Text9.Text), 144 + 757 * A) '頭像號碼
+            ' SelectedIndex is an Integer, so this writes four bytes, 146 to 149. The write at 147
+            ' must stay after it to replace the extra bytes. Every combo write and literal 255 write
+            ' below depends on the same order.
+            FilePut(1, Combo26.SelectedIndex, 146 + 757 * A)
 
-        FilePut(1, CShort(Text10.Text), 147 + 757 * A) '父親
-        FilePut(1, CShort(Text11.Text), 149 + 757 * A) '母親
-        FilePut(1, CShort(Text12.Text), 151 + 757 * A) '配偶
-        FilePut(1, Combo35.SelectedIndex, 153 + 757 * A)
-        FilePut(1, CShort(Text15.Text), 154 + 757 * A)
+            FilePut(1, CShort(Text10.Text), 147 + 757 * A) '父親
+            FilePut(1, CShort(Text11.Text), 149 + 757 * A) '母親
+            FilePut(1, CShort(Text12.Text), 151 + 757 * A) '配偶
+            FilePut(1, Combo35.SelectedIndex, 153 + 757 * A)
+            FilePut(1, CShort(Text15.Text), 154 + 757 * A)
 
-        FilePut(1, PA(0), 156 + 757 * A) '史實1
-        FilePut(1, PA(1), 158 + 757 * A) '史實2
-        FilePut(1, CByte(Text17.Text), 160 + 757 * A)
-        FilePut(1, PA(2), 161 + 757 * A)
+            FilePut(1, PA(0), 156 + 757 * A) '史實1
+            FilePut(1, PA(1), 158 + 757 * A) '史實2
+            FilePut(1, CByte(Text17.Text), 160 + 757 * A)
+            FilePut(1, PA(2), 161 + 757 * A)
 
-        FilePut(1, CShort(Text16.Text), 165 + 757 * A)
-        FilePut(1, PB(0), 166 + 757 * A)
-        FilePut(1, PB(1), 168 + 757 * A)
-        FilePut(1, PB(2), 170 + 757 * A)
-        FilePut(1, PB(3), 172 + 757 * A)
-        FilePut(1, PB(4), 174 + 757 * A)
+            FilePut(1, CShort(Text16.Text), 165 + 757 * A)
+            FilePut(1, PB(0), 166 + 757 * A)
+            FilePut(1, PB(1), 168 + 757 * A)
+            FilePut(1, PB(2), 170 + 757 * A)
+            FilePut(1, PB(3), 172 + 757 * A)
+            FilePut(1, PB(4), 174 + 757 * A)
 
-        FilePut(1, PC(0), 176 + 757 * A)
-        FilePut(1, PC(1), 178 + 757 * A)
-        FilePut(1, PC(2), 180 + 757 * A)
-        FilePut(1, PC(3), 182 + 757 * A)
-        FilePut(1, PC(4), 184 + 757 * A)
+            FilePut(1, PC(0), 176 + 757 * A)
+            FilePut(1, PC(1), 178 + 757 * A)
+            FilePut(1, PC(2), 180 + 757 * A)
+            FilePut(1, PC(3), 182 + 757 * A)
+            FilePut(1, PC(4), 184 + 757 * A)
 
-        FilePut(1, CByte(8), 191 + 757 * A) '預設0C,11登錄為08
-        FilePut(1, PA(6), 193 + 757 * A)
-        FilePut(1, Combo25.SelectedIndex, 198 + 757 * A)
-        FilePut(1, Combo24.SelectedIndex, 199 + 757 * A)
-        FilePut(1, Combo23.SelectedIndex, 200 + 757 * A)
-        FilePut(1, Combo22.SelectedIndex, 201 + 757 * A)
-        FilePut(1, Combo21.SelectedIndex, 202 + 757 * A)
-        FilePut(1, Combo20.SelectedIndex, 203 + 757 * A)
+            FilePut(1, CByte(8), 191 + 757 * A) '預設0C,11登錄為08
+            FilePut(1, PA(6), 193 + 757 * A)
+            FilePut(1, Combo25.SelectedIndex, 198 + 757 * A)
+            FilePut(1, Combo24.SelectedIndex, 199 + 757 * A)
+            FilePut(1, Combo23.SelectedIndex, 200 + 757 * A)
+            FilePut(1, Combo22.SelectedIndex, 201 + 757 * A)
+            FilePut(1, Combo21.SelectedIndex, 202 + 757 * A)
+            FilePut(1, Combo20.SelectedIndex, 203 + 757 * A)
 
-        FilePut(1, CByte(Text4.Text), 204 + 757 * A) '兵科適正
-        FilePut(1, CByte(Text5.Text), 205 + 757 * A) '兵科適正
-        FilePut(1, CByte(Text6.Text), 206 + 757 * A) '兵科適正
-        FilePut(1, CByte(Text7.Text), 207 + 757 * A) '兵科適正
-        FilePut(1, CByte(Text8.Text), 208 + 757 * A) '兵科適正
-        FilePut(1, Combo48.SelectedIndex, 209 + 757 * A)
-        FilePut(1, Combo49.SelectedIndex, 210 + 757 * A)
-        FilePut(1, Combo50.SelectedIndex, 211 + 757 * A)
-        FilePut(1, Combo51.SelectedIndex, 212 + 757 * A)
-        FilePut(1, Combo52.SelectedIndex, 213 + 757 * A)
+            FilePut(1, CByte(Text4.Text), 204 + 757 * A) '兵科適正
+            FilePut(1, CByte(Text5.Text), 205 + 757 * A) '兵科適正
+            FilePut(1, CByte(Text6.Text), 206 + 757 * A) '兵科適正
+            FilePut(1, CByte(Text7.Text), 207 + 757 * A) '兵科適正
+            FilePut(1, CByte(Text8.Text), 208 + 757 * A) '兵科適正
+            FilePut(1, Combo48.SelectedIndex, 209 + 757 * A)
+            FilePut(1, Combo49.SelectedIndex, 210 + 757 * A)
+            FilePut(1, Combo50.SelectedIndex, 211 + 757 * A)
+            FilePut(1, Combo51.SelectedIndex, 212 + 757 * A)
+            FilePut(1, Combo52.SelectedIndex, 213 + 757 * A)
 
-        ' Index 12 is the empty choice and is stored as 255.
-        If Combo36.SelectedIndex = 12 Then FilePut(1, 255, 214 + 757 * A) Else FilePut(1, Combo36.SelectedIndex, 214 + 757 * A)
-        ' Index 100 is stored as 255.
-        If Combo1.SelectedIndex = 100 Then FilePut(1, 255, 215 + 757 * A) Else FilePut(1, Combo1.SelectedIndex, 215 + 757 * A)
+            ' Index 12 is the empty choice and is stored as 255.
+            If Combo36.SelectedIndex = 12 Then FilePut(1, 255, 214 + 757 * A) Else FilePut(1, Combo36.SelectedIndex, 214 + 757 * A)
+            ' Index 100 is stored as 255.
+            If Combo1.SelectedIndex = 100 Then FilePut(1, 255, 215 + 757 * A) Else FilePut(1, Combo1.SelectedIndex, 215 + 757 * A)
 
-        FilePut(1, Combo2.SelectedIndex, 216 + 757 * A)
-        FilePut(1, Combo3.SelectedIndex, 217 + 757 * A)
-        FilePut(1, Combo4.SelectedIndex, 218 + 757 * A)
-        FilePut(1, Combo5.SelectedIndex, 219 + 757 * A)
-        FilePut(1, Combo6.SelectedIndex, 220 + 757 * A)
-        FilePut(1, Combo18.SelectedIndex, 221 + 757 * A)
-        FilePut(1, Combo19.SelectedIndex, 222 + 757 * A)
-        FilePut(1, Combo17.SelectedIndex, 223 + 757 * A)
-        FilePut(1, Combo7.SelectedIndex, 224 + 757 * A)
-        FilePut(1, Combo8.SelectedIndex, 225 + 757 * A)
+            FilePut(1, Combo2.SelectedIndex, 216 + 757 * A)
+            FilePut(1, Combo3.SelectedIndex, 217 + 757 * A)
+            FilePut(1, Combo4.SelectedIndex, 218 + 757 * A)
+            FilePut(1, Combo5.SelectedIndex, 219 + 757 * A)
+            FilePut(1, Combo6.SelectedIndex, 220 + 757 * A)
+            FilePut(1, Combo18.SelectedIndex, 221 + 757 * A)
+            FilePut(1, Combo19.SelectedIndex, 222 + 757 * A)
+            FilePut(1, Combo17.SelectedIndex, 223 + 757 * A)
+            FilePut(1, Combo7.SelectedIndex, 224 + 757 * A)
+            FilePut(1, Combo8.SelectedIndex, 225 + 757 * A)
 
-        FilePut(1, DDD(0), 226 + 757 * A)
-        FilePut(1, DDD(1), 227 + 757 * A)
-        FilePut(1, DDD(2), 228 + 757 * A)
-        FilePut(1, DDD(3), 229 + 757 * A)
-        FilePut(1, DDD(4), 230 + 757 * A)
-        FilePut(1, DDD(5), 231 + 757 * A)
-        FilePut(1, DDD(6), 232 + 757 * A)
-        FilePut(1, DDD(7), 233 + 757 * A)
-        FilePut(1, DDD(10), 234 + 757 * A)
+            FilePut(1, DDD(0), 226 + 757 * A)
+            FilePut(1, DDD(1), 227 + 757 * A)
+            FilePut(1, DDD(2), 228 + 757 * A)
+            FilePut(1, DDD(3), 229 + 757 * A)
+            FilePut(1, DDD(4), 230 + 757 * A)
+            FilePut(1, DDD(5), 231 + 757 * A)
+            FilePut(1, DDD(6), 232 + 757 * A)
+            FilePut(1, DDD(7), 233 + 757 * A)
+            FilePut(1, DDD(10), 234 + 757 * A)
 
-        ' Index 6 is stored as 255. The four-byte Integer written at 236 is cut back to one byte
-        ' by the writes at 237, 238 and 239 that follow.
-        If Combo28.SelectedIndex = 6 Then FilePut(1, 255, 236 + 757 * A) Else FilePut(1, Combo28.SelectedIndex, 236 + 757 * A)
-        If Combo27.SelectedIndex = 6 Then FilePut(1, 255, 237 + 757 * A) Else FilePut(1, Combo27.SelectedIndex, 237 + 757 * A)
+            ' Index 6 is stored as 255. The four-byte Integer written at 236 is cut back to one byte
+            ' by the writes at 237, 238 and 239 that follow.
+            If Combo28.SelectedIndex = 6 Then FilePut(1, 255, 236 + 757 * A) Else FilePut(1, Combo28.SelectedIndex, 236 + 757 * A)
+            If Combo27.SelectedIndex = 6 Then FilePut(1, 255, 237 + 757 * A) Else FilePut(1, Combo27.SelectedIndex, 237 + 757 * A)
 
-        FilePut(1, CByte(Text13.Text), 238 + 757 * A)
-        Dim selectItem As Byte
-        ' Flags fill bits 3 to 7, and bits 0 to 2 are always written as zero. Check1 and Check3
-        ' give 8 + 32 = 40.
-        If Check1.Checked = True Then selectItem = selectItem + 8
-        If Check2.Checked = True Then selectItem = selectItem + 16
-        If Check3.Checked = True Then selectItem = selectItem + 32
-        If Check4.Checked = True Then selectItem = selectItem + 64
-        If Check5.Checked = True Then selectItem = selectItem + 128
-        FilePut(1, selectItem, 239 + 757 * A)
+            FilePut(1, CByte(Text13.Text), 238 + 757 * A)
+            Dim selectItem As Byte
+            ' Flags fill bits 3 to 7, and bits 0 to 2 are always written as zero. Check1 and Check3
+            ' give 8 + 32 = 40.
+            If Check1.Checked = True Then selectItem = selectItem + 8
+            If Check2.Checked = True Then selectItem = selectItem + 16
+            If Check3.Checked = True Then selectItem = selectItem + 32
+            If Check4.Checked = True Then selectItem = selectItem + 64
+            If Check5.Checked = True Then selectItem = selectItem + 128
+            FilePut(1, selectItem, 239 + 757 * A)
 
-        FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text14.Text), 243 + 757 * A) 'Profile
+            FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text14.Text), 243 + 757 * A) 'Profile
 
-        FilePut(1, PA(3), 826 + 757 * A) '史實3
-        FilePut(1, PA(4), 828 + 757 * A) '史實4
-        FilePut(1, PA(5), 830 + 757 * A) '史實5
-        FileClose(1)
+            FilePut(1, PA(3), 826 + 757 * A) '史實3
+            FilePut(1, PA(4), 828 + 757 * A) '史實4
+            FilePut(1, PA(5), 830 + 757 * A) '史實5
+        Finally
+            FileClose(1)
+        End Try
     End Sub
 
     ''' <summary>
@@ -304,8 +308,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub 刪除新武將ToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 刪除新武將ToolStripMenuItem.Click
+        ' With no row selected there is nothing to delete.
+        If ListBox1.SelectedIndex < 0 Then Exit Sub
         FileOpen(1, tmpData, OpenMode.Binary)
-        ' A row must be selected. Otherwise SelectedIndex is -1 and CByte throws.
         BBS = CByte(ListBox1.SelectedIndex)
 
         ' Only the working copy tmpData changes. The game file is replaced when the records are
@@ -534,10 +539,12 @@ Partial Public Class Form1
         ' This local hides the form's Path field. It holds the archive that matched.
         Dim Path As String = ""
         Dim PicIndex As Integer
+        ' A missing add-on folder holds no faces.
+        If Not My.Computer.FileSystem.DirectoryExists(FceAddonDir) Then Exit Sub
         For Each fceName As String In My.Computer.FileSystem.GetFiles(FceAddonDir, FileIO.SearchOption.SearchAllSubDirectories, "*.fce")
             Dim fName = My.Computer.FileSystem.GetName(fceName)
             Dim tmpFce As String
-            tmpFce = FceAddonDir & fName
+            tmpFce = fceName
             If System.IO.File.Exists(tmpFce) Then
                 FileOpen(1, tmpFce, OpenMode.Binary)
                 Dim baseNum, TotalPicNum As Integer

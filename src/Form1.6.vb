@@ -8,6 +8,8 @@ Partial Public Class Form1
 
     Private Sub 替換爆擊圖ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 替換爆擊圖ToolStripMenuItem.Click
         Dim FFff As String
+        ' With no critical-hit image picked there is nothing to write.
+        If ComboBox5.SelectedIndex < 0 Then Exit Sub
         ' Text9 is compared as a number, so text that is not numeric throws here. Values of 2200
         ' and up go to the addon file.
         If Text9.Text > -1 Then
@@ -21,7 +23,8 @@ Partial Public Class Form1
                 FileClose(1)
             Else
                 ' In the addon file the record number comes from PicAdd's selection, not from
-                ' Text9.
+                ' Text9. With no face picked there, nothing is written.
+                If PicAdd.SelectedIndex < 0 Then Exit Sub
                 FileOpen(1, FceAddonPath, OpenMode.Binary)
                 FilePut(1, CByte(Me.ComboBox5.SelectedIndex), 20 + CShort(PicAdd.SelectedIndex) * 4 + 3)
                 FileClose(1)

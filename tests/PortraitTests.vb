@@ -6,6 +6,7 @@ Public Class PortraitTests
     Implements IDisposable
     Private ReadOnly MakeData As String = NewMakeData(NewFolder())
     Private ReadOnly Addon As String = System.IO.Path.Combine(AddonDir, "s11test.fce")
+    Private ReadOnly InSubfolder As String = System.IO.Path.Combine(AddonDir, "sub", "s11test.fce")
     Private ReadOnly Faces As String
 
     Public Sub New()
@@ -18,6 +19,7 @@ Public Class PortraitTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         File.Delete(Addon)
+        File.Delete(InSubfolder)
     End Sub
 
     Private Sub AssertFace(f As Form1, face As Integer, crit As Integer)
@@ -79,6 +81,12 @@ Public Class PortraitTests
             Assert.Equal("2201", f.Text9.Text)
             Assert.Equal(1, f.PicAdd.SelectedIndex)
             AssertFace(f, 2201, 2)
+            ' and in an archive in a subfolder
+            Directory.CreateDirectory(System.IO.Path.GetDirectoryName(InSubfolder))
+            File.Move(Addon, InSubfolder)
+            f.ListBox1.SelectedIndex = 0
+            f.ListBox1.SelectedIndex = 2
+            AssertFace(f, 2201, 2)
         End Using
     End Sub
 
@@ -88,14 +96,22 @@ Public Class PortraitTests
             Load(f, MakeData)
             f.SSTab1.SelectedIndex = 4
             f.Text9.Text = "432"
+            ' with no critical-hit image picked, nothing is written
+            f.ComboBox5.SelectedIndex = -1
+            f.替換爆擊圖ToolStripMenuItem.PerformClick()
+            Assert.Equal(7, CInt(File.ReadAllBytes(Faces)(20 + 432 * 4 + 2)))
             f.ComboBox5.SelectedIndex = 10
             Assert.Equal(30, CInt(Centre(f.PictureBox3.Image).R))
             f.替換爆擊圖ToolStripMenuItem.PerformClick()
             Assert.Equal(10, CInt(File.ReadAllBytes(Faces)(20 + 432 * 4 + 2)))
             ' from 2200 on: the add-on archive picked, at PicAdd's index
             f.AddonList.DropDownItems.Cast(Of ToolStripItem).Single(Function(i) i.Text = "s11test.fce").PerformClick()
-            f.PicAdd.SelectedIndex = 1
             f.Text9.Text = "2201"
+            ' with no face picked in the archive, nothing is written
+            Dim before() As Byte = File.ReadAllBytes(Addon)
+            f.替換爆擊圖ToolStripMenuItem.PerformClick()
+            Assert.Equal(before, File.ReadAllBytes(Addon))
+            f.PicAdd.SelectedIndex = 1
             f.ComboBox5.SelectedIndex = 11
             f.替換爆擊圖ToolStripMenuItem.PerformClick()
             Assert.Equal(11, CInt(File.ReadAllBytes(Addon)(20 + 1 * 4 + 2)))

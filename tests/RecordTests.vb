@@ -79,6 +79,11 @@ Public Class RecordTests
             f.Combo16.SelectedIndex = 3
             f.R3D2.Checked = True
             f.Combo9.SelectedIndex = 128
+            ' an empty number stops the save, and the next save still opens the working copy
+            f.Text10.Text = ""
+            Assert.Throws(Of InvalidCastException)(Sub() f.儲存登錄武將ToolStripMenuItem.PerformClick())
+            Assert.Equal(Original, File.ReadAllBytes(MakeData))
+            f.Text10.Text = "850"
             f.儲存登錄武將ToolStripMenuItem.PerformClick()
 
             Dim r() As Byte = Record(MakeData, 0)

@@ -10,9 +10,12 @@ Public Class SettingsTests
             Assert.False(f.中文版ToolStripMenuItem.Checked)
             Assert.False(f.PK版ToolStripMenuItem.Checked)
             Assert.Equal(5, f.SSTab1.TabPages.Count)
-            ' Path is the game folder: the face and, without PK, san11res.bin's critical-hit image.
-            Directory.CreateDirectory(System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), "KOEI", "San11", "FaceData"))
+            ' The 932 edition's add-on folder does not exist: the records load, and an add-on face is not found.
             Load(f, NewMakeData(NewFolder()))
+            Assert.Equal(0, f.AddonList.DropDownItems.Count)
+            f.ListBox1.SelectedIndex = 2
+            Assert.Equal("2201", f.Text9.Text)
+            ' Path is the game folder: the face and, without PK, san11res.bin's critical-hit image.
             f.Option1.Checked = True
             f.PicNormal.SelectedIndex = 432
             Assert.Equal(FaceColour(432, False), Centre(f.PictureBox2.Image))
