@@ -4,11 +4,11 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The number is the upper bound, so PA holds seven elements.
+    ''' The number is the upper bound, so Relations holds seven elements.
     ''' </summary>
-    Dim PA(6) As Short
-    Dim PB(4) As Short
-    Dim PC(4) As Short
+    Dim Relations(6) As Short
+    Dim CloseOfficers(4) As Short
+    Dim DislikedOfficers(4) As Short
     Dim DDD(10) As Byte
 
     Private AppPath As String = My.Application.Info.DirectoryPath.ToString
@@ -20,7 +20,7 @@ Partial Public Class Form1
     Private tmpData As String = (AppPath & "\~SaveData.tmp")
     Private Pic3D As String = (AppPath & "\3D\")
 
-    Dim LKK As New ArrayList
+    Dim SearchPicIndex As New ArrayList
 
     Public Sub New()
         InitializeComponent()

@@ -115,68 +115,68 @@ Partial Public Class Form1
         End If
         PK = 讀取設定("PK")
     End Sub
-    Private Sub 關於本程式ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 關於本程式ToolStripMenuItem.Click
+    Private Sub 關於本程式ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 關於本程式ToolStripMenuItem.Click
         MsgBox("Build 7.9.20.0 By DALSALOR　", MsgBoxStyle.Information)
     End Sub
 
     ''' <summary>
     ''' One shared Combo30 is moved over whichever label is being edited, and its Top tells which
     ''' slot gets the choice. Each label therefore needs its own Top, since the first matching Case
-    ''' wins. PA has slots 0-6, PB and PC have slots 0-4.
+    ''' wins. Relations has slots 0-6, CloseOfficers and DislikedOfficers have slots 0-4.
     ''' </summary>
     Private Sub Combo30_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Combo30.SelectedIndexChanged
         Select Case Combo30.Top
             Case LabelA.Top
                 LabelA.Text = Combo30.SelectedItem
-                PA(0) = Combo30.SelectedIndex
+                Relations(0) = Combo30.SelectedIndex
             Case LabelB.Top
                 LabelB.Text = Combo30.SelectedItem
-                PA(1) = Combo30.SelectedIndex
+                Relations(1) = Combo30.SelectedIndex
             Case LabelC.Top
                 LabelC.Text = Combo30.SelectedItem
-                PA(2) = Combo30.SelectedIndex
+                Relations(2) = Combo30.SelectedIndex
             Case LabelD.Top
                 LabelD.Text = Combo30.SelectedItem
-                PA(3) = Combo30.SelectedIndex
+                Relations(3) = Combo30.SelectedIndex
             Case LabelE.Top
                 LabelE.Text = Combo30.SelectedItem
-                PA(4) = Combo30.SelectedIndex
+                Relations(4) = Combo30.SelectedIndex
             Case LabelF.Top
                 LabelF.Text = Combo30.SelectedItem
-                PA(5) = Combo30.SelectedIndex
+                Relations(5) = Combo30.SelectedIndex
             Case LabelG.Top
                 LabelG.Text = Combo30.SelectedItem
-                PA(6) = Combo30.SelectedIndex
+                Relations(6) = Combo30.SelectedIndex
             Case LabelRB1.Top
                 LabelRB1.Text = Combo30.SelectedItem
-                PB(0) = Combo30.SelectedIndex
+                CloseOfficers(0) = Combo30.SelectedIndex
             Case LabelRB2.Top
                 LabelRB2.Text = Combo30.SelectedItem
-                PB(1) = Combo30.SelectedIndex
+                CloseOfficers(1) = Combo30.SelectedIndex
             Case LabelRB3.Top
                 LabelRB3.Text = Combo30.SelectedItem
-                PB(2) = Combo30.SelectedIndex
+                CloseOfficers(2) = Combo30.SelectedIndex
             Case LabelRB4.Top
                 LabelRB4.Text = Combo30.SelectedItem
-                PB(3) = Combo30.SelectedIndex
+                CloseOfficers(3) = Combo30.SelectedIndex
             Case LabelRB5.Top
                 LabelRB5.Text = Combo30.SelectedItem
-                PB(4) = Combo30.SelectedIndex
+                CloseOfficers(4) = Combo30.SelectedIndex
             Case LabelRH1.Top
                 LabelRH1.Text = Combo30.SelectedItem
-                PC(0) = Combo30.SelectedIndex
+                DislikedOfficers(0) = Combo30.SelectedIndex
             Case LabelRH2.Top
                 LabelRH2.Text = Combo30.SelectedItem
-                PC(1) = Combo30.SelectedIndex
+                DislikedOfficers(1) = Combo30.SelectedIndex
             Case LabelRH3.Top
                 LabelRH3.Text = Combo30.SelectedItem
-                PC(2) = Combo30.SelectedIndex
+                DislikedOfficers(2) = Combo30.SelectedIndex
             Case LabelRH4.Top
                 LabelRH4.Text = Combo30.SelectedItem
-                PC(3) = Combo30.SelectedIndex
+                DislikedOfficers(3) = Combo30.SelectedIndex
             Case LabelRH5.Top
                 LabelRH5.Text = Combo30.SelectedItem
-                PC(4) = Combo30.SelectedIndex
+                DislikedOfficers(4) = Combo30.SelectedIndex
         End Select
     End Sub
 
@@ -187,7 +187,7 @@ Partial Public Class Form1
             ' edited before.
             Combo30.Left = LabelA.Left
             Combo30.Top = LabelA.Top
-            Combo30.SelectedIndex = PA(0)
+            Combo30.SelectedIndex = Relations(0)
             Combo30.Visible = True
         End If
     End Sub
@@ -195,7 +195,7 @@ Partial Public Class Form1
         If RB2.Checked = True Then
             Combo30.Left = LabelB.Left
             Combo30.Top = LabelB.Top
-            Combo30.SelectedIndex = PA(1)
+            Combo30.SelectedIndex = Relations(1)
             Combo30.Visible = True
         End If
     End Sub
@@ -203,7 +203,7 @@ Partial Public Class Form1
         If RB3.Checked = True Then
             Combo30.Left = LabelC.Left
             Combo30.Top = LabelC.Top
-            Combo30.SelectedIndex = PA(2)
+            Combo30.SelectedIndex = Relations(2)
             Combo30.Visible = True
         End If
     End Sub
@@ -211,7 +211,7 @@ Partial Public Class Form1
         If RB4.Checked = True Then
             Combo30.Left = LabelD.Left
             Combo30.Top = LabelD.Top
-            Combo30.SelectedIndex = PA(3)
+            Combo30.SelectedIndex = Relations(3)
             Combo30.Visible = True
         End If
     End Sub
@@ -219,7 +219,7 @@ Partial Public Class Form1
         If RB5.Checked = True Then
             Combo30.Left = LabelE.Left
             Combo30.Top = LabelE.Top
-            Combo30.SelectedIndex = PA(4)
+            Combo30.SelectedIndex = Relations(4)
             Combo30.Visible = True
         End If
     End Sub
@@ -227,7 +227,7 @@ Partial Public Class Form1
         If RB6.Checked = True Then
             Combo30.Left = LabelF.Left
             Combo30.Top = LabelF.Top
-            Combo30.SelectedIndex = PA(5)
+            Combo30.SelectedIndex = Relations(5)
             Combo30.Visible = True
         End If
     End Sub
@@ -235,7 +235,7 @@ Partial Public Class Form1
         If RB7.Checked = True Then
             Combo30.Left = LabelG.Left
             Combo30.Top = LabelG.Top
-            Combo30.SelectedIndex = PA(6)
+            Combo30.SelectedIndex = Relations(6)
             Combo30.Visible = True
         End If
     End Sub
@@ -243,7 +243,7 @@ Partial Public Class Form1
         If RBL1.Checked = True Then
             Combo30.Left = LabelRB1.Left
             Combo30.Top = LabelRB1.Top
-            Combo30.SelectedIndex = PB(0)
+            Combo30.SelectedIndex = CloseOfficers(0)
             Combo30.Visible = True
         End If
     End Sub
@@ -251,7 +251,7 @@ Partial Public Class Form1
         If RBL2.Checked = True Then
             Combo30.Left = LabelRB2.Left
             Combo30.Top = LabelRB2.Top
-            Combo30.SelectedIndex = PB(1)
+            Combo30.SelectedIndex = CloseOfficers(1)
             Combo30.Visible = True
         End If
     End Sub
@@ -259,7 +259,7 @@ Partial Public Class Form1
         If RBL3.Checked = True Then
             Combo30.Left = LabelRB3.Left
             Combo30.Top = LabelRB3.Top
-            Combo30.SelectedIndex = PB(2)
+            Combo30.SelectedIndex = CloseOfficers(2)
             Combo30.Visible = True
         End If
     End Sub
@@ -267,7 +267,7 @@ Partial Public Class Form1
         If RBL4.Checked = True Then
             Combo30.Left = LabelRB4.Left
             Combo30.Top = LabelRB4.Top
-            Combo30.SelectedIndex = PB(3)
+            Combo30.SelectedIndex = CloseOfficers(3)
             Combo30.Visible = True
         End If
     End Sub
@@ -275,7 +275,7 @@ Partial Public Class Form1
         If RBL5.Checked = True Then
             Combo30.Left = LabelRB5.Left
             Combo30.Top = LabelRB5.Top
-            Combo30.SelectedIndex = PB(4)
+            Combo30.SelectedIndex = CloseOfficers(4)
             Combo30.Visible = True
         End If
     End Sub
@@ -283,7 +283,7 @@ Partial Public Class Form1
         If RBH1.Checked = True Then
             Combo30.Left = LabelRH1.Left
             Combo30.Top = LabelRH1.Top
-            Combo30.SelectedIndex = PC(0)
+            Combo30.SelectedIndex = DislikedOfficers(0)
             Combo30.Visible = True
         End If
     End Sub
@@ -291,7 +291,7 @@ Partial Public Class Form1
         If RBH2.Checked = True Then
             Combo30.Left = LabelRH2.Left
             Combo30.Top = LabelRH2.Top
-            Combo30.SelectedIndex = PC(1)
+            Combo30.SelectedIndex = DislikedOfficers(1)
             Combo30.Visible = True
         End If
     End Sub
@@ -299,7 +299,7 @@ Partial Public Class Form1
         If RBH3.Checked = True Then
             Combo30.Left = LabelRH3.Left
             Combo30.Top = LabelRH3.Top
-            Combo30.SelectedIndex = PC(2)
+            Combo30.SelectedIndex = DislikedOfficers(2)
             Combo30.Visible = True
         End If
     End Sub
@@ -307,7 +307,7 @@ Partial Public Class Form1
         If RBH4.Checked = True Then
             Combo30.Left = LabelRH4.Left
             Combo30.Top = LabelRH4.Top
-            Combo30.SelectedIndex = PC(3)
+            Combo30.SelectedIndex = DislikedOfficers(3)
             Combo30.Visible = True
         End If
     End Sub
@@ -315,7 +315,7 @@ Partial Public Class Form1
         If RBH5.Checked = True Then
             Combo30.Left = LabelRH5.Left
             Combo30.Top = LabelRH5.Top
-            Combo30.SelectedIndex = PC(4)
+            Combo30.SelectedIndex = DislikedOfficers(4)
             Combo30.Visible = True
         End If
     End Sub
@@ -438,7 +438,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub 載入登錄武將ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 載入登錄武將ToolStripMenuItem.Click
         ListBox1.Items.Clear()
-        Dim FT(3), FE(3) As Byte
+        Dim SurnameBytes(3), GivenNameBytes(3) As Byte
         If OpenFile1.ShowDialog = Windows.Forms.DialogResult.OK Then
 
             ToolStripProgressBar1.Maximum = 150
@@ -447,27 +447,27 @@ Partial Public Class Form1
 
             FileCopy(OpenFile1.FileName, tmpData)
             FileOpen(1, tmpData, OpenMode.Binary)
-            Dim sTT, sEE As String
-            Dim sTo As String
+            Dim sSurname, sGivenName As String
+            Dim sName As String
             For i As Integer = 0 To 149
                 ' FileGet positions are 1-based. Record i keeps a 4-byte field at 91 + 757*i and
                 ' another at 96 + 757*i, with one byte between them not read. For example, i = 2
                 ' reads at 1605 and 1610.
-                FileGet(1, FT, 91 + 757 * i)
+                FileGet(1, SurnameBytes, 91 + 757 * i)
                 ' A zero first byte marks an empty slot. It still gets a "(No Data)" row, so the
                 ' ListBox index always equals the record index.
-                If FT(0) <> 0 Then
-                    FileGet(1, FE, 96 + 757 * i)
+                If SurnameBytes(0) <> 0 Then
+                    FileGet(1, GivenNameBytes, 96 + 757 * i)
 
                     ' The bytes are decoded with the chosen edition's code page (950 Big5 or 932
                     ' Shift-JIS), so the wrong edition setting gives garbled names.
-                    sTT = System.Text.Encoding.GetEncoding(GameLanguage).GetString(FT)
-                    sEE = System.Text.Encoding.GetEncoding(GameLanguage).GetString(FE)
+                    sSurname = System.Text.Encoding.GetEncoding(GameLanguage).GetString(SurnameBytes)
+                    sGivenName = System.Text.Encoding.GetEncoding(GameLanguage).GetString(GivenNameBytes)
                     ' Null padding is dropped from both 4-byte fields, and the two parts are
                     ' joined into one display name.
-                    sTo = sTT.Replace(vbNullChar, Nothing) & sEE.Replace(vbNullChar, Nothing)
+                    sName = sSurname.Replace(vbNullChar, Nothing) & sGivenName.Replace(vbNullChar, Nothing)
 
-                    ListBox1.Items.Add(sTo)
+                    ListBox1.Items.Add(sName)
                 Else
                     ListBox1.Items.Add("(No Data)")
                 End If
@@ -510,7 +510,7 @@ Partial Public Class Form1
     ''' Picking an add-on pack turns off the three built-in portrait sets, so only the pack list
     ''' stays enabled.
     ''' </summary>
-    Private Sub AddonList_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles AddonList.DropDownItemClicked
+    Private Sub AddonList_DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles AddonList.DropDownItemClicked
         Option1.Checked = False
         Option2.Checked = False
         Option3.Checked = False
@@ -523,17 +523,17 @@ Partial Public Class Form1
         FceAddonPath = FceAddonDir & e.ClickedItem.Text
 
         If System.IO.File.Exists(FceAddonPath) Then
-            Dim aLI, LC As Integer
+            Dim TotalPicNum, baseNum As Integer
             FileOpen(1, FceAddonPath, OpenMode.Binary)
             ' Reads two 32-bit integers at byte offsets 8 and 12: the first portrait number and
-            ' the count. With LC = 700 and aLI = 3, the list shows 700, 701, 702. A count of zero
-            ' or less leaves the list empty.
-            FileGet(1, LC, 9)
-            FileGet(1, aLI, 13)
+            ' the count. With baseNum = 700 and TotalPicNum = 3, the list shows 700, 701, 702. A
+            ' count of zero or less leaves the list empty.
+            FileGet(1, baseNum, 9)
+            FileGet(1, TotalPicNum, 13)
 
             PicAdd.Items.Clear()
-            For i As Integer = 0 To aLI - 1
-                PicAdd.Items.Add(LC + i)
+            For i As Integer = 0 To TotalPicNum - 1
+                PicAdd.Items.Add(baseNum + i)
             Next
             FileClose(1)
         Else

@@ -8,15 +8,15 @@ Partial Public Class Form1
         For i = 0 To 6
             ' 1000 marks an empty slot in the form and is stored as -1. The arrays are changed in
             ' place, so a second call writes the same values.
-            If PA(i) = 1000 Then PA(i) = -1
+            If Relations(i) = 1000 Then Relations(i) = -1
         Next i
 
         For i = 0 To 4
-            If PB(i) = 1000 Then PB(i) = -1
+            If CloseOfficers(i) = 1000 Then CloseOfficers(i) = -1
         Next i
 
         For i = 0 To 4
-            If PC(i) = 1000 Then PC(i) = -1
+            If DislikedOfficers(i) = 1000 Then DislikedOfficers(i) = -1
         Next i
 
         ' 128 becomes 255 only for entries 1 to 7 and 10. DDD(0), DDD(8) and DDD(9) are written
@@ -30,7 +30,7 @@ Partial Public Class Form1
         Try
             ' Each record is 757 bytes and positions are 1-based. With A = 2 the surname starts at 91
             ' + 1514 = 1605.
-            Dim A As Byte = BBSL
+            Dim A As Byte = SelectedRecord
 
             ' FilePut writes only as many bytes as the text encodes to, so the record is cleared
             ' first. Otherwise a shorter name would keep the tail of the old one.
@@ -55,26 +55,26 @@ Partial Public Class Form1
             FilePut(1, Combo35.SelectedIndex, 153 + 757 * A)
             FilePut(1, CShort(Text15.Text), 154 + 757 * A)
 
-            FilePut(1, PA(0), 156 + 757 * A) '史實1
-            FilePut(1, PA(1), 158 + 757 * A) '史實2
+            FilePut(1, Relations(0), 156 + 757 * A) '史實1
+            FilePut(1, Relations(1), 158 + 757 * A) '史實2
             FilePut(1, CByte(Text17.Text), 160 + 757 * A)
-            FilePut(1, PA(2), 161 + 757 * A)
+            FilePut(1, Relations(2), 161 + 757 * A)
 
             FilePut(1, CShort(Text16.Text), 165 + 757 * A)
-            FilePut(1, PB(0), 166 + 757 * A)
-            FilePut(1, PB(1), 168 + 757 * A)
-            FilePut(1, PB(2), 170 + 757 * A)
-            FilePut(1, PB(3), 172 + 757 * A)
-            FilePut(1, PB(4), 174 + 757 * A)
+            FilePut(1, CloseOfficers(0), 166 + 757 * A)
+            FilePut(1, CloseOfficers(1), 168 + 757 * A)
+            FilePut(1, CloseOfficers(2), 170 + 757 * A)
+            FilePut(1, CloseOfficers(3), 172 + 757 * A)
+            FilePut(1, CloseOfficers(4), 174 + 757 * A)
 
-            FilePut(1, PC(0), 176 + 757 * A)
-            FilePut(1, PC(1), 178 + 757 * A)
-            FilePut(1, PC(2), 180 + 757 * A)
-            FilePut(1, PC(3), 182 + 757 * A)
-            FilePut(1, PC(4), 184 + 757 * A)
+            FilePut(1, DislikedOfficers(0), 176 + 757 * A)
+            FilePut(1, DislikedOfficers(1), 178 + 757 * A)
+            FilePut(1, DislikedOfficers(2), 180 + 757 * A)
+            FilePut(1, DislikedOfficers(3), 182 + 757 * A)
+            FilePut(1, DislikedOfficers(4), 184 + 757 * A)
 
             FilePut(1, CByte(8), 191 + 757 * A) '預設0C,11登錄為08
-            FilePut(1, PA(6), 193 + 757 * A)
+            FilePut(1, Relations(6), 193 + 757 * A)
             FilePut(1, Combo25.SelectedIndex, 198 + 757 * A)
             FilePut(1, Combo24.SelectedIndex, 199 + 757 * A)
             FilePut(1, Combo23.SelectedIndex, 200 + 757 * A)
@@ -125,32 +125,33 @@ Partial Public Class Form1
             If Combo27.SelectedIndex = 6 Then FilePut(1, 255, 237 + 757 * A) Else FilePut(1, Combo27.SelectedIndex, 237 + 757 * A)
 
             FilePut(1, CByte(Text13.Text), 238 + 757 * A)
-            Dim selectItem As Byte
+            Dim DebateSkills As Byte
             ' Flags fill bits 3 to 7, and bits 0 to 2 are always written as zero. Check1 and Check3
             ' give 8 + 32 = 40.
-            If Check1.Checked = True Then selectItem = selectItem + 8
-            If Check2.Checked = True Then selectItem = selectItem + 16
-            If Check3.Checked = True Then selectItem = selectItem + 32
-            If Check4.Checked = True Then selectItem = selectItem + 64
-            If Check5.Checked = True Then selectItem = selectItem + 128
-            FilePut(1, selectItem, 239 + 757 * A)
+            If Check1.Checked = True Then DebateSkills = DebateSkills + 8
+            If Check2.Checked = True Then DebateSkills = DebateSkills + 16
+            If Check3.Checked = True Then DebateSkills = DebateSkills + 32
+            If Check4.Checked = True Then DebateSkills = DebateSkills + 64
+            If Check5.Checked = True Then DebateSkills = DebateSkills + 128
+            FilePut(1, DebateSkills, 239 + 757 * A)
 
             FilePut(1, Encoding.GetEncoding(GameLanguage).GetBytes(Text14.Text), 243 + 757 * A) 'Profile
 
-            FilePut(1, PA(3), 826 + 757 * A) '史實3
-            FilePut(1, PA(4), 828 + 757 * A) '史實4
-            FilePut(1, PA(5), 830 + 757 * A) '史實5
+            FilePut(1, Relations(3), 826 + 757 * A) '史實3
+            FilePut(1, Relations(4), 828 + 757 * A) '史實4
+            FilePut(1, Relations(5), 830 + 757 * A) '史實5
         Finally
             FileClose(1)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Reads record BBSL of tmpData into the form, position by position as tmpSaveData writes it.
+    ''' Reads record SelectedRecord of tmpData into the form, position by position as tmpSaveData
+    ''' writes it.
     ''' </summary>
     Private Sub ListBox1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ListBox1.SelectedIndexChanged
         If ListBox1.SelectedIndex < 0 Then Exit Sub
-        BBSL = CByte(ListBox1.SelectedIndex)
+        SelectedRecord = CByte(ListBox1.SelectedIndex)
         Dim i As Byte
 
         FileOpen(1, tmpData, OpenMode.Binary)
@@ -166,16 +167,16 @@ Partial Public Class Form1
         Text12.Text = 讀取數值(151) '配偶
         Combo35.SelectedIndex = 讀取位元組(153)
         Text15.Text = 讀取數值(154)
-        PA(0) = 讀取數值(156) '史實1
-        PA(1) = 讀取數值(158) '史實2
+        Relations(0) = 讀取數值(156) '史實1
+        Relations(1) = 讀取數值(158) '史實2
         Text17.Text = 讀取位元組(160)
-        PA(2) = 讀取數值(161)
+        Relations(2) = 讀取數值(161)
         Text16.Text = 讀取位元組(165)
         For i = 0 To 4
-            PB(i) = 讀取數值(166 + 2 * i)
-            PC(i) = 讀取數值(176 + 2 * i)
+            CloseOfficers(i) = 讀取數值(166 + 2 * i)
+            DislikedOfficers(i) = 讀取數值(176 + 2 * i)
         Next i
-        PA(6) = 讀取數值(193)
+        Relations(6) = 讀取數值(193)
         Combo25.SelectedIndex = 讀取位元組(198)
         Combo24.SelectedIndex = 讀取位元組(199)
         Combo23.SelectedIndex = 讀取位元組(200)
@@ -212,48 +213,48 @@ Partial Public Class Form1
         If 讀取位元組(236) = 255 Then Combo28.SelectedIndex = 6 Else Combo28.SelectedIndex = 讀取位元組(236)
         If 讀取位元組(237) = 255 Then Combo27.SelectedIndex = 6 Else Combo27.SelectedIndex = 讀取位元組(237)
         Text13.Text = 讀取位元組(238)
-        Dim selectItem As Byte = 讀取位元組(239)
-        Check1.Checked = (selectItem And 8) <> 0
-        Check2.Checked = (selectItem And 16) <> 0
-        Check3.Checked = (selectItem And 32) <> 0
-        Check4.Checked = (selectItem And 64) <> 0
-        Check5.Checked = (selectItem And 128) <> 0
+        Dim DebateSkills As Byte = 讀取位元組(239)
+        Check1.Checked = (DebateSkills And 8) <> 0
+        Check2.Checked = (DebateSkills And 16) <> 0
+        Check3.Checked = (DebateSkills And 32) <> 0
+        Check4.Checked = (DebateSkills And 64) <> 0
+        Check5.Checked = (DebateSkills And 128) <> 0
         Text14.Text = 讀取文字(243, 583, GameLanguage) 'Profile
-        PA(3) = 讀取數值(826) '史實3
-        PA(4) = 讀取數值(828) '史實4
-        PA(5) = 讀取數值(830) '史實5
+        Relations(3) = 讀取數值(826) '史實3
+        Relations(4) = 讀取數值(828) '史實4
+        Relations(5) = 讀取數值(830) '史實5
         FileClose(1)
 
         ' The empty markers that tmpSaveData stores, -1 and 255, are 1000 and 128 in the form.
         For i = 0 To 6
-            If PA(i) = -1 Then PA(i) = 1000
+            If Relations(i) = -1 Then Relations(i) = 1000
         Next i
         For i = 0 To 4
-            If PB(i) = -1 Then PB(i) = 1000
-            If PC(i) = -1 Then PC(i) = 1000
+            If CloseOfficers(i) = -1 Then CloseOfficers(i) = 1000
+            If DislikedOfficers(i) = -1 Then DislikedOfficers(i) = 1000
         Next i
         For i = 1 To 7
             If DDD(i) = 255 Then DDD(i) = 128
         Next i
         If DDD(10) = 255 Then DDD(10) = 128
 
-        LabelA.Text = Combo30.Items(PA(0))
-        LabelB.Text = Combo30.Items(PA(1))
-        LabelC.Text = Combo30.Items(PA(2))
-        LabelD.Text = Combo30.Items(PA(3))
-        LabelE.Text = Combo30.Items(PA(4))
-        LabelF.Text = Combo30.Items(PA(5))
-        LabelG.Text = Combo30.Items(PA(6))
-        LabelRB1.Text = Combo30.Items(PB(0))
-        LabelRB2.Text = Combo30.Items(PB(1))
-        LabelRB3.Text = Combo30.Items(PB(2))
-        LabelRB4.Text = Combo30.Items(PB(3))
-        LabelRB5.Text = Combo30.Items(PB(4))
-        LabelRH1.Text = Combo30.Items(PC(0))
-        LabelRH2.Text = Combo30.Items(PC(1))
-        LabelRH3.Text = Combo30.Items(PC(2))
-        LabelRH4.Text = Combo30.Items(PC(3))
-        LabelRH5.Text = Combo30.Items(PC(4))
+        LabelA.Text = Combo30.Items(Relations(0))
+        LabelB.Text = Combo30.Items(Relations(1))
+        LabelC.Text = Combo30.Items(Relations(2))
+        LabelD.Text = Combo30.Items(Relations(3))
+        LabelE.Text = Combo30.Items(Relations(4))
+        LabelF.Text = Combo30.Items(Relations(5))
+        LabelG.Text = Combo30.Items(Relations(6))
+        LabelRB1.Text = Combo30.Items(CloseOfficers(0))
+        LabelRB2.Text = Combo30.Items(CloseOfficers(1))
+        LabelRB3.Text = Combo30.Items(CloseOfficers(2))
+        LabelRB4.Text = Combo30.Items(CloseOfficers(3))
+        LabelRB5.Text = Combo30.Items(CloseOfficers(4))
+        LabelRH1.Text = Combo30.Items(DislikedOfficers(0))
+        LabelRH2.Text = Combo30.Items(DislikedOfficers(1))
+        LabelRH3.Text = Combo30.Items(DislikedOfficers(2))
+        LabelRH4.Text = Combo30.Items(DislikedOfficers(3))
+        LabelRH5.Text = Combo30.Items(DislikedOfficers(4))
         L3D1.Text = Combo9.Items(DDD(1))
         L3D2.Text = Combo9.Items(DDD(2))
         L3D3.Text = Combo9.Items(DDD(3))
@@ -278,22 +279,23 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reads text at a 1-based position of record BBSL in file 1, up to the first zero byte.
+    ''' Reads text at a 1-based position of record SelectedRecord in file 1, up to the first zero
+    ''' byte.
     ''' </summary>
     Private Function 讀取文字(ByVal 位置 As Integer, ByVal 長度 As Integer, ByVal 字碼頁 As Integer) As String
         Dim B(長度 - 1) As Byte
-        FileGet(1, B, 位置 + 757 * BBSL)
+        FileGet(1, B, 位置 + 757 * SelectedRecord)
         Dim N As Integer = Array.IndexOf(B, CByte(0))
         If N < 0 Then N = 長度
         Return Encoding.GetEncoding(字碼頁).GetString(B, 0, N)
     End Function
 
     Private Function 讀取數值(ByVal 位置 As Integer) As Short
-        FileGet(1, 讀取數值, 位置 + 757 * BBSL)
+        FileGet(1, 讀取數值, 位置 + 757 * SelectedRecord)
     End Function
 
     Private Function 讀取位元組(ByVal 位置 As Integer) As Byte
-        FileGet(1, 讀取位元組, 位置 + 757 * BBSL)
+        FileGet(1, 讀取位元組, 位置 + 757 * SelectedRecord)
     End Function
 
     Private Sub Combo16_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Combo16.SelectedIndexChanged
@@ -311,14 +313,14 @@ Partial Public Class Form1
         ' With no row selected there is nothing to delete.
         If ListBox1.SelectedIndex < 0 Then Exit Sub
         FileOpen(1, tmpData, OpenMode.Binary)
-        BBS = CByte(ListBox1.SelectedIndex)
+        DeletedRecord = CByte(ListBox1.SelectedIndex)
 
         ' Only the working copy tmpData changes. The game file is replaced when the records are
         ' saved.
-        FilePut(1, My.Resources.Empty, 91 + 757 * BBS) '初始化data
+        FilePut(1, My.Resources.Empty, 91 + 757 * DeletedRecord) '初始化data
 
         FileClose(1)
-        ListBox1.Items(BBS) = "(No Data)"
+        ListBox1.Items(DeletedRecord) = "(No Data)"
         ' Mono does not raise SelectedIndexChanged when the selected item's text changes, as Windows does.
         ListBox1_SelectedIndexChanged(ListBox1, EventArgs.Empty)
     End Sub
@@ -384,45 +386,45 @@ Partial Public Class Form1
             Dim PicTypeOrder As Byte
             FileGet(1, PicTypeOrder, 20 + PicAdd.SelectedIndex * 4 + 3)
 
-            Dim PosBigIndex, TotalSize As Integer
-            Dim PosSmallIndex, PostotalSize As Integer
+            Dim PosBigIndex, BigSize As Integer
+            Dim PosSmallIndex, SmallSize As Integer
             PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicAdd.SelectedIndex * 4 * 2
             PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicAdd.SelectedIndex) * 4 * 2
 
-            FileGet(1, TotalSize, PosBigIndex + 4) '853 PublicFilePos
-            FileGet(1, PostotalSize, PosSmallIndex + 4) '853 PublicFilePos
+            FileGet(1, BigSize, PosBigIndex + 4) '853 PublicFilePos
+            FileGet(1, SmallSize, PosSmallIndex + 4) '853 PublicFilePos
 
-            If TotalSize = 0 Then
+            If BigSize = 0 Then
                 PictureBox1.Image = Nothing
                 PictureBox2.Image = Nothing
                 FileClose(1)
             Else
-                Dim PosFilePos As Integer
-                Dim PData() As Byte
+                Dim BigFilePos As Integer
+                Dim BigData() As Byte
 
-                Dim PosFilePoss As Integer
-                Dim PDatas() As Byte
+                Dim SmallFilePos As Integer
+                Dim SmallData() As Byte
                 '舊服之大圖
-                FileGet(1, PosFilePos, PosBigIndex + 0) '25 PublicFilePos
-                ReDim PData(TotalSize - 24 - 1)
-                FileGet(1, PData, PosFilePos + 24 + 1)
-                Dim tmpbigHead As New System.IO.MemoryStream(My.Resources.San11BMPL)
-                Dim tmpbigHead2 As New System.IO.MemoryStream(PData)
-                Dim tmpbigHead3 As New System.IO.MemoryStream
-                tmpbigHead.WriteTo(tmpbigHead3)
-                tmpbigHead2.WriteTo(tmpbigHead3)
-                PictureBox2.Image = Image.FromStream(tmpbigHead3)
+                FileGet(1, BigFilePos, PosBigIndex + 0) '25 PublicFilePos
+                ReDim BigData(BigSize - 24 - 1)
+                FileGet(1, BigData, BigFilePos + 24 + 1)
+                Dim bigHeader As New System.IO.MemoryStream(My.Resources.San11BMPL)
+                Dim bigPixels As New System.IO.MemoryStream(BigData)
+                Dim bigBitmap As New System.IO.MemoryStream
+                bigHeader.WriteTo(bigBitmap)
+                bigPixels.WriteTo(bigBitmap)
+                PictureBox2.Image = Image.FromStream(bigBitmap)
 
                 '舊服之小圖
-                FileGet(1, PosFilePoss, PosSmallIndex + 0) '25 PublicFilePos
-                ReDim PDatas(PostotalSize - 24 - 1)
-                FileGet(1, PDatas, PosFilePoss + 24 + 1)
-                Dim tmpbigHead5 As New System.IO.MemoryStream(My.Resources.San11BMPS)
-                Dim tmpbigHead6 As New System.IO.MemoryStream(PDatas)
-                Dim tmpbigHead7 As New System.IO.MemoryStream
-                tmpbigHead5.WriteTo(tmpbigHead7)
-                tmpbigHead6.WriteTo(tmpbigHead7)
-                PictureBox1.Image = Image.FromStream(tmpbigHead7)
+                FileGet(1, SmallFilePos, PosSmallIndex + 0) '25 PublicFilePos
+                ReDim SmallData(SmallSize - 24 - 1)
+                FileGet(1, SmallData, SmallFilePos + 24 + 1)
+                Dim smallHeader As New System.IO.MemoryStream(My.Resources.San11BMPS)
+                Dim smallPixels As New System.IO.MemoryStream(SmallData)
+                Dim smallBitmap As New System.IO.MemoryStream
+                smallHeader.WriteTo(smallBitmap)
+                smallPixels.WriteTo(smallBitmap)
+                PictureBox1.Image = Image.FromStream(smallBitmap)
 
                 FileClose(1)
             End If
@@ -459,12 +461,12 @@ Partial Public Class Form1
 
 
         Dim superData As New System.IO.MemoryStream(My.Resources.San11Super)
-        Dim tmpData2 As New System.IO.MemoryStream(PosData)
-        Dim tmpData3 As New System.IO.MemoryStream
+        Dim superPixels As New System.IO.MemoryStream(PosData)
+        Dim superBitmap As New System.IO.MemoryStream
 
-        superData.WriteTo(tmpData3)
-        tmpData2.WriteTo(tmpData3)
-        PictureBox3.Image = Image.FromStream(tmpData3)
+        superData.WriteTo(superBitmap)
+        superPixels.WriteTo(superBitmap)
+        PictureBox3.Image = Image.FromStream(superBitmap)
         FileClose(1)
     End Sub
 
@@ -473,7 +475,7 @@ Partial Public Class Form1
         FCEPath = Path & "\Media\face\san11face00.fce"
         If System.IO.File.Exists(FCEPath) Then
             FileOpen(1, FCEPath, OpenMode.Binary)
-            Dim TotalPicNum, TotalSize, PostotalSize, PosBigIndex, PosSmallIndex As Integer
+            Dim TotalPicNum, BigSize, SmallSize, PosBigIndex, PosSmallIndex As Integer
             FileGet(1, TotalPicNum, 13)
             Dim PicTypeOrder As Byte
             ' This is the third byte of the face's 4-byte entry, counted from position 21. It
@@ -485,42 +487,42 @@ Partial Public Class Form1
             ' read from 449, and the small pair is at 1269.
             PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicIndex * 4 * 2
             PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicIndex) * 4 * 2
-            FileGet(1, TotalSize, PosBigIndex + 4)
-            FileGet(1, PostotalSize, PosSmallIndex + 4)
+            FileGet(1, BigSize, PosBigIndex + 4)
+            FileGet(1, SmallSize, PosSmallIndex + 4)
             ' A zero size means the slot holds no image. Both previews are cleared and ComboBox5
             ' is still updated.
-            If TotalSize = 0 Then
+            If BigSize = 0 Then
                 PictureBox1.Image = Nothing
                 PictureBox2.Image = Nothing
                 FileClose(1)
             Else
-                Dim PosFilePos, PosFilePoss As Integer
-                Dim PData() As Byte
-                Dim PDatas() As Byte
+                Dim BigFilePos, SmallFilePos As Integer
+                Dim BigData() As Byte
+                Dim SmallData() As Byte
                 '舊服之大圖
-                FileGet(1, PosFilePos, PosBigIndex + 0)
+                FileGet(1, BigFilePos, PosBigIndex + 0)
                 ' The stored size counts a 24-byte header, which is skipped on read. The pixel
                 ' bytes are appended to the San11BMPL header resource so Image.FromStream can
                 ' decode them.
-                ReDim PData(TotalSize - 24 - 1)
-                FileGet(1, PData, PosFilePos + 24 + 1)
-                Dim tmpbigHead As New System.IO.MemoryStream(My.Resources.San11BMPL)
-                Dim tmpbigHead2 As New System.IO.MemoryStream(PData)
-                Dim tmpbigHead3 As New System.IO.MemoryStream
-                tmpbigHead.WriteTo(tmpbigHead3)
-                tmpbigHead2.WriteTo(tmpbigHead3)
-                PictureBox2.Image = Image.FromStream(tmpbigHead3)
+                ReDim BigData(BigSize - 24 - 1)
+                FileGet(1, BigData, BigFilePos + 24 + 1)
+                Dim bigHeader As New System.IO.MemoryStream(My.Resources.San11BMPL)
+                Dim bigPixels As New System.IO.MemoryStream(BigData)
+                Dim bigBitmap As New System.IO.MemoryStream
+                bigHeader.WriteTo(bigBitmap)
+                bigPixels.WriteTo(bigBitmap)
+                PictureBox2.Image = Image.FromStream(bigBitmap)
 
                 '舊服之小圖
-                FileGet(1, PosFilePoss, PosSmallIndex + 0) '25 PublicFilePos
-                ReDim PDatas(PostotalSize - 24 - 1)
-                FileGet(1, PDatas, PosFilePoss + 24 + 1)
-                Dim tmpbigHead5 As New System.IO.MemoryStream(My.Resources.San11BMPS)
-                Dim tmpbigHead6 As New System.IO.MemoryStream(PDatas)
-                Dim tmpbigHead7 As New System.IO.MemoryStream
-                tmpbigHead5.WriteTo(tmpbigHead7)
-                tmpbigHead6.WriteTo(tmpbigHead7)
-                PictureBox1.Image = Image.FromStream(tmpbigHead7)
+                FileGet(1, SmallFilePos, PosSmallIndex + 0) '25 PublicFilePos
+                ReDim SmallData(SmallSize - 24 - 1)
+                FileGet(1, SmallData, SmallFilePos + 24 + 1)
+                Dim smallHeader As New System.IO.MemoryStream(My.Resources.San11BMPS)
+                Dim smallPixels As New System.IO.MemoryStream(SmallData)
+                Dim smallBitmap As New System.IO.MemoryStream
+                smallHeader.WriteTo(smallBitmap)
+                smallPixels.WriteTo(smallBitmap)
+                PictureBox1.Image = Image.FromStream(smallBitmap)
                 FileClose(1)
             End If
 
@@ -535,7 +537,7 @@ Partial Public Class Form1
     End Sub
 
     Public Sub AddonPicShow()
-        Dim test As String = ""
+        Dim found As String = ""
         ' This local hides the form's Path field. It holds the archive that matched.
         Dim Path As String = ""
         Dim PicIndex As Integer
@@ -554,7 +556,7 @@ Partial Public Class Form1
                 FileGet(1, TotalPicNum, 13)
                 For i As Integer = 0 To TotalPicNum - 1
                     If Text9.Text = (baseNum + i) Then
-                        test = "Y"
+                        found = "Y"
                         Path = tmpFce
                         FceAddonPath = tmpFce
                         PicIndex = CInt(i)
@@ -586,7 +588,7 @@ Partial Public Class Form1
 
         ' The loop above clears all three pictures after each archive it scans, so the match is
         ' drawn again here. If several archives hold the number, the last one scanned wins.
-        If test = "Y" Then
+        If found = "Y" Then
             FileOpen(1, Path, OpenMode.Binary)
             Dim TotalPicNum As Integer
 
@@ -594,45 +596,45 @@ Partial Public Class Form1
             Dim PicTypeOrder As Byte
             FileGet(1, PicTypeOrder, 20 + PicIndex * 4 + 3)
 
-            Dim PosBigIndex, TotalSize As Integer
-            Dim PosSmallIndex, PostotalSize As Integer
+            Dim PosBigIndex, BigSize As Integer
+            Dim PosSmallIndex, SmallSize As Integer
             PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicIndex * 4 * 2
             PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicIndex) * 4 * 2
 
-            FileGet(1, TotalSize, PosBigIndex + 4) '853 PublicFilePos
-            FileGet(1, PostotalSize, PosSmallIndex + 4) '853 PublicFilePos
+            FileGet(1, BigSize, PosBigIndex + 4) '853 PublicFilePos
+            FileGet(1, SmallSize, PosSmallIndex + 4) '853 PublicFilePos
 
-            If TotalSize = 0 Then
+            If BigSize = 0 Then
                 PictureBox1.Image = Nothing
                 PictureBox2.Image = Nothing
                 FileClose(1)
             Else
-                Dim PosFilePos As Integer
-                Dim PData() As Byte
+                Dim BigFilePos As Integer
+                Dim BigData() As Byte
 
-                Dim PosFilePoss As Integer
-                Dim PDatas() As Byte
+                Dim SmallFilePos As Integer
+                Dim SmallData() As Byte
                 '舊服之大圖
-                FileGet(1, PosFilePos, PosBigIndex + 0) '25 PublicFilePos
-                ReDim PData(TotalSize - 24 - 1)
-                FileGet(1, PData, PosFilePos + 24 + 1)
-                Dim tmpbigHead As New System.IO.MemoryStream(My.Resources.San11BMPL)
-                Dim tmpbigHead2 As New System.IO.MemoryStream(PData)
-                Dim tmpbigHead3 As New System.IO.MemoryStream
-                tmpbigHead.WriteTo(tmpbigHead3)
-                tmpbigHead2.WriteTo(tmpbigHead3)
-                PictureBox2.Image = Image.FromStream(tmpbigHead3)
+                FileGet(1, BigFilePos, PosBigIndex + 0) '25 PublicFilePos
+                ReDim BigData(BigSize - 24 - 1)
+                FileGet(1, BigData, BigFilePos + 24 + 1)
+                Dim bigHeader As New System.IO.MemoryStream(My.Resources.San11BMPL)
+                Dim bigPixels As New System.IO.MemoryStream(BigData)
+                Dim bigBitmap As New System.IO.MemoryStream
+                bigHeader.WriteTo(bigBitmap)
+                bigPixels.WriteTo(bigBitmap)
+                PictureBox2.Image = Image.FromStream(bigBitmap)
 
                 '舊服之小圖
-                FileGet(1, PosFilePoss, PosSmallIndex + 0) '25 PublicFilePos
-                ReDim PDatas(PostotalSize - 24 - 1)
-                FileGet(1, PDatas, PosFilePoss + 24 + 1)
-                Dim tmpbigHead5 As New System.IO.MemoryStream(My.Resources.San11BMPS)
-                Dim tmpbigHead6 As New System.IO.MemoryStream(PDatas)
-                Dim tmpbigHead7 As New System.IO.MemoryStream
-                tmpbigHead5.WriteTo(tmpbigHead7)
-                tmpbigHead6.WriteTo(tmpbigHead7)
-                PictureBox1.Image = Image.FromStream(tmpbigHead7)
+                FileGet(1, SmallFilePos, PosSmallIndex + 0) '25 PublicFilePos
+                ReDim SmallData(SmallSize - 24 - 1)
+                FileGet(1, SmallData, SmallFilePos + 24 + 1)
+                Dim smallHeader As New System.IO.MemoryStream(My.Resources.San11BMPS)
+                Dim smallPixels As New System.IO.MemoryStream(SmallData)
+                Dim smallBitmap As New System.IO.MemoryStream
+                smallHeader.WriteTo(smallBitmap)
+                smallPixels.WriteTo(smallBitmap)
+                PictureBox1.Image = Image.FromStream(smallBitmap)
 
 
 

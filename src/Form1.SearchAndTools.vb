@@ -7,15 +7,15 @@ Partial Public Class Form1
     Public WithEvents Combo1 As System.Windows.Forms.ComboBox
 
     Private Sub 替換爆擊圖ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 替換爆擊圖ToolStripMenuItem.Click
-        Dim FFff As String
+        Dim FCEPath As String
         ' With no critical-hit image picked there is nothing to write.
         If ComboBox5.SelectedIndex < 0 Then Exit Sub
         ' Text9 is compared as a number, so text that is not numeric throws here. Values of 2200
         ' and up go to the addon file.
         If Text9.Text > -1 Then
             If Text9.Text < 2200 Then
-                FFff = Path & "\Media\face\san11face00.fce"
-                FileOpen(1, FFff, OpenMode.Binary)
+                FCEPath = Path & "\Media\face\san11face00.fce"
+                FileOpen(1, FCEPath, OpenMode.Binary)
                 ' FilePut positions in Binary mode count from 1. Each portrait owns 4 bytes after
                 ' the first 20, and the image index goes in the 3rd slot of that record, so
                 ' portrait 5 is written at position 20 + 5*4 + 3 = 43.
@@ -50,22 +50,22 @@ Partial Public Class Form1
 
     Public Sub Search_Pic()
         List1.Items.Clear()
-        ' LKK parallels List1 row by row and maps each row to a portrait number.
-        LKK.Clear()
+        ' SearchPicIndex parallels List1 row by row and maps each row to a portrait number.
+        SearchPicIndex.Clear()
         Dim I As Integer
         For I = 0 To PicNormal.Items.Count - 1
             ' InStr returns 0 when there is no match. An empty search would match every item,
             ' which is why Command1 is disabled while the text is empty.
             If InStr(PicNormal.Items.Item(I), TextBox1.Text) Then
                 List1.Items.Add(PicNormal.Items.Item(I))
-                LKK.Add(I)
+                SearchPicIndex.Add(I)
             End If
         Next
         For I = 0 To PicOld.Items.Count - 1
             If InStr(PicOld.Items.Item(I), TextBox1.Text) Then
                 List1.Items.Add(PicOld.Items.Item(I))
                 ' Old portraits are shifted by 1000 so both lists can share one number range.
-                LKK.Add(I + 1000)
+                SearchPicIndex.Add(I + 1000)
             End If
         Next
     End Sub
@@ -84,8 +84,8 @@ Partial Public Class Form1
 
     Private Sub List1_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles List1.SelectedIndexChanged
         If List1.SelectedIndex < 0 Then Exit Sub
-        BMPShow(LKK(List1.SelectedIndex))
-        頭像編號 = LKK(List1.SelectedIndex)
+        BMPShow(SearchPicIndex(List1.SelectedIndex))
+        頭像編號 = SearchPicIndex(List1.SelectedIndex)
     End Sub
 
     Private Sub PictureBox2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PictureBox2.Click

@@ -38,7 +38,7 @@ Partial Public Class Form1
     ''' Byte holds 0 to 255. With the default overflow checking, assigning a larger or a negative
     ''' value throws OverflowException instead of wrapping.
     ''' </summary>
-    Dim BBS, BBSL As Byte
+    Dim DeletedRecord, SelectedRecord As Byte
     '列表
 
     '為 Windows Form 設計工具的必要項
