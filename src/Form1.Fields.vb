@@ -11,14 +11,14 @@ Partial Public Class Form1
     Dim DislikedOfficers(4) As Short
     Dim DDD(10) As Byte
 
-    Private AppPath As String = My.Application.Info.DirectoryPath.ToString
-    Private SetPath As String = (My.Application.Info.DirectoryPath & "\Config.ini")
+    Private AppPath As String = My.Application.Info.DirectoryPath
+    Private SetPath As String = AppPath & "\Config.ini"
     ''' <summary>
     ''' Field initializers run in declaration order, so AppPath must stay above this line or this
     ''' path starts without the program folder.
     ''' </summary>
-    Private tmpData As String = (AppPath & "\~SaveData.tmp")
-    Private Pic3D As String = (AppPath & "\3D\")
+    Private tmpData As String = AppPath & "\~SaveData.tmp"
+    Private Pic3D As String = AppPath & "\3D\"
 
     Dim SearchPicIndex As New ArrayList
 

@@ -10,10 +10,7 @@ Partial Public Class Form1
         Dim Sect As String = "GameInfo"
 
         Dim sb As New System.Text.StringBuilder(512)
-        Dim sbI As UInt32
-        sbI = Convert.ToUInt32(512)
-        Dim l As UInt32
-        l = GetPrivateProfileString(Sect, 項目, "", sb, sbI, SetPath)
+        GetPrivateProfileString(Sect, 項目, "", sb, sb.Capacity, SetPath)
 
         讀取設定 = sb.ToString
     End Function
@@ -25,11 +22,8 @@ Partial Public Class Form1
         Dim Sect As String = "GameInfo"
 
         Dim sb As New System.Text.StringBuilder(512)
-        Dim sbI As UInt32
-        sbI = Convert.ToUInt32(512)
-        sb = sb.Append(寫入值)
-        Dim l As UInt32
-        l = WritePrivateProfileString(Sect, 項目, sb, SetPath)
+        sb.Append(寫入值)
+        WritePrivateProfileString(Sect, 項目, sb, SetPath)
     End Sub
 
 #End Region

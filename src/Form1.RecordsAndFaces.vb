@@ -391,8 +391,8 @@ Partial Public Class Form1
             PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicAdd.SelectedIndex * 4 * 2
             PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicAdd.SelectedIndex) * 4 * 2
 
-            FileGet(1, BigSize, PosBigIndex + 4) '853 PublicFilePos
-            FileGet(1, SmallSize, PosSmallIndex + 4) '853 PublicFilePos
+            FileGet(1, BigSize, PosBigIndex + 4)
+            FileGet(1, SmallSize, PosSmallIndex + 4)
 
             If BigSize = 0 Then
                 PictureBox1.Image = Nothing
@@ -405,7 +405,7 @@ Partial Public Class Form1
                 Dim SmallFilePos As Integer
                 Dim SmallData() As Byte
                 '舊服之大圖
-                FileGet(1, BigFilePos, PosBigIndex + 0) '25 PublicFilePos
+                FileGet(1, BigFilePos, PosBigIndex + 0)
                 ReDim BigData(BigSize - 24 - 1)
                 FileGet(1, BigData, BigFilePos + 24 + 1)
                 Dim bigHeader As New System.IO.MemoryStream(My.Resources.San11BMPL)
@@ -416,7 +416,7 @@ Partial Public Class Form1
                 PictureBox2.Image = Image.FromStream(bigBitmap)
 
                 '舊服之小圖
-                FileGet(1, SmallFilePos, PosSmallIndex + 0) '25 PublicFilePos
+                FileGet(1, SmallFilePos, PosSmallIndex + 0)
                 ReDim SmallData(SmallSize - 24 - 1)
                 FileGet(1, SmallData, SmallFilePos + 24 + 1)
                 Dim smallHeader As New System.IO.MemoryStream(My.Resources.San11BMPS)
@@ -438,8 +438,7 @@ Partial Public Class Form1
             PictureBox1.Image = Nothing
             PictureBox2.Image = Nothing
             PictureBox3.Image = Nothing
-            Dim mb As Microsoft.VisualBasic.MsgBoxResult
-            mb = MsgBox("圖檔讀取錯誤", MsgBoxStyle.Critical)
+            MsgBox("圖檔讀取錯誤", MsgBoxStyle.Critical)
         End If
     End Sub
 
@@ -452,11 +451,11 @@ Partial Public Class Form1
             FileOpen(1, Res, OpenMode.Binary)
             ' With PK = 1 and ComboBox5 index 2, reading starts at 123308201 + 2097200 =
             ' 125405401.
-            FileGet(1, PosData, 123308201 + 1048600 * ComboBox5.SelectedIndex, , )
+            FileGet(1, PosData, 123308201 + 1048600 * ComboBox5.SelectedIndex)
 
         Else
             FileOpen(1, Res, OpenMode.Binary)
-            FileGet(1, PosData, 107481217 + 1048600 * ComboBox5.SelectedIndex, , )
+            FileGet(1, PosData, 107481217 + 1048600 * ComboBox5.SelectedIndex)
         End If
 
 
@@ -514,7 +513,7 @@ Partial Public Class Form1
                 PictureBox2.Image = Image.FromStream(bigBitmap)
 
                 '舊服之小圖
-                FileGet(1, SmallFilePos, PosSmallIndex + 0) '25 PublicFilePos
+                FileGet(1, SmallFilePos, PosSmallIndex + 0)
                 ReDim SmallData(SmallSize - 24 - 1)
                 FileGet(1, SmallData, SmallFilePos + 24 + 1)
                 Dim smallHeader As New System.IO.MemoryStream(My.Resources.San11BMPS)
@@ -531,24 +530,19 @@ Partial Public Class Form1
             PictureBox1.Image = Nothing
             PictureBox2.Image = Nothing
             PictureBox3.Image = Nothing
-            Dim mb As Microsoft.VisualBasic.MsgBoxResult
-            mb = MsgBox("圖檔讀取錯誤", MsgBoxStyle.Critical)
+            MsgBox("圖檔讀取錯誤", MsgBoxStyle.Critical)
         End If
     End Sub
 
     Public Sub AddonPicShow()
         Dim found As String = ""
-        ' This local hides the form's Path field. It holds the archive that matched.
-        Dim Path As String = ""
         Dim PicIndex As Integer
         ' A missing add-on folder holds no faces.
         If Not My.Computer.FileSystem.DirectoryExists(FceAddonDir) Then Exit Sub
         For Each fceName As String In My.Computer.FileSystem.GetFiles(FceAddonDir, FileIO.SearchOption.SearchAllSubDirectories, "*.fce")
             Dim fName = My.Computer.FileSystem.GetName(fceName)
-            Dim tmpFce As String
-            tmpFce = fceName
-            If System.IO.File.Exists(tmpFce) Then
-                FileOpen(1, tmpFce, OpenMode.Binary)
+            If System.IO.File.Exists(fceName) Then
+                FileOpen(1, fceName, OpenMode.Binary)
                 Dim baseNum, TotalPicNum As Integer
                 ' Position 9 holds the first face number in this archive, and position 13 holds
                 ' the face count.
@@ -557,9 +551,8 @@ Partial Public Class Form1
                 For i As Integer = 0 To TotalPicNum - 1
                     If Text9.Text = (baseNum + i) Then
                         found = "Y"
-                        Path = tmpFce
-                        FceAddonPath = tmpFce
-                        PicIndex = CInt(i)
+                        FceAddonPath = fceName
+                        PicIndex = i
                         PicAdd.Items.Clear()
                         For j As Integer = 0 To TotalPicNum - 1
                             PicAdd.Items.Add(baseNum + j)
@@ -589,7 +582,7 @@ Partial Public Class Form1
         ' The loop above clears all three pictures after each archive it scans, so the match is
         ' drawn again here. If several archives hold the number, the last one scanned wins.
         If found = "Y" Then
-            FileOpen(1, Path, OpenMode.Binary)
+            FileOpen(1, FceAddonPath, OpenMode.Binary)
             Dim TotalPicNum As Integer
 
             FileGet(1, TotalPicNum, 13)
@@ -601,8 +594,8 @@ Partial Public Class Form1
             PosBigIndex = 20 + 4 * TotalPicNum + 1 + PicIndex * 4 * 2
             PosSmallIndex = 20 + 4 * TotalPicNum + 1 + (TotalPicNum + 2 * PicIndex) * 4 * 2
 
-            FileGet(1, BigSize, PosBigIndex + 4) '853 PublicFilePos
-            FileGet(1, SmallSize, PosSmallIndex + 4) '853 PublicFilePos
+            FileGet(1, BigSize, PosBigIndex + 4)
+            FileGet(1, SmallSize, PosSmallIndex + 4)
 
             If BigSize = 0 Then
                 PictureBox1.Image = Nothing
@@ -615,7 +608,7 @@ Partial Public Class Form1
                 Dim SmallFilePos As Integer
                 Dim SmallData() As Byte
                 '舊服之大圖
-                FileGet(1, BigFilePos, PosBigIndex + 0) '25 PublicFilePos
+                FileGet(1, BigFilePos, PosBigIndex + 0)
                 ReDim BigData(BigSize - 24 - 1)
                 FileGet(1, BigData, BigFilePos + 24 + 1)
                 Dim bigHeader As New System.IO.MemoryStream(My.Resources.San11BMPL)
@@ -626,7 +619,7 @@ Partial Public Class Form1
                 PictureBox2.Image = Image.FromStream(bigBitmap)
 
                 '舊服之小圖
-                FileGet(1, SmallFilePos, PosSmallIndex + 0) '25 PublicFilePos
+                FileGet(1, SmallFilePos, PosSmallIndex + 0)
                 ReDim SmallData(SmallSize - 24 - 1)
                 FileGet(1, SmallData, SmallFilePos + 24 + 1)
                 Dim smallHeader As New System.IO.MemoryStream(My.Resources.San11BMPS)

@@ -26,7 +26,7 @@ Partial Public Class Form1
                 ' Text9. With no face picked there, nothing is written.
                 If PicAdd.SelectedIndex < 0 Then Exit Sub
                 FileOpen(1, FceAddonPath, OpenMode.Binary)
-                FilePut(1, CByte(Me.ComboBox5.SelectedIndex), 20 + CShort(PicAdd.SelectedIndex) * 4 + 3)
+                FilePut(1, CByte(Me.ComboBox5.SelectedIndex), 20 + PicAdd.SelectedIndex * 4 + 3)
                 FileClose(1)
             End If
         End If
@@ -112,13 +112,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MadEditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MadEditToolStripMenuItem.Click
-        Dim XXX As String
-        XXX = My.Application.Info.DirectoryPath & "\MadEdit-0.2.7\MadEdit.exe"
-        Shell(XXX, AppWinStyle.NormalFocus)
+        Shell(AppPath & "\MadEdit-0.2.7\MadEdit.exe", AppWinStyle.NormalFocus)
     End Sub
     Private Sub 使用說明ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 使用說明ToolStripMenuItem.Click
-        Dim XZVv2006_ As String
-        XZVv2006_ = "Notepad " & My.Application.Info.DirectoryPath & "\ReadMe.txt"
-        Shell(XZVv2006_, AppWinStyle.NormalFocus)
+        Shell("Notepad " & AppPath & "\ReadMe.txt", AppWinStyle.NormalFocus)
     End Sub
 End Class
