@@ -3,9 +3,6 @@ Imports System.IO.File
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' The number is the upper bound, so Relations holds seven elements.
-    ''' </summary>
     Dim Relations(6) As Short
     Dim CloseOfficers(4) As Short
     Dim DislikedOfficers(4) As Short

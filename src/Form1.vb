@@ -12,16 +12,12 @@ Partial Public Class Form1
     ''' </summary>
     Declare Function GetPrivateProfileString Lib "kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As UInteger, ByVal lpFileName As String) As UInteger
     ''' <summary>
-    ''' The third parameter carries the value to write, not a result. Passing Nothing as the value
-    ''' deletes the key, and Nothing as the key deletes the whole section. The file is created if it
-    ''' does not exist, and a zero return means the write failed. Strings go through the ANSI code
-    ''' page here too, so text written and read back is limited to the same characters.
+    ''' Passing Nothing as the value deletes the key, and Nothing as the key deletes the whole
+    ''' section. The file is created if it does not exist, and a zero return means the write failed.
+    ''' Strings go through the ANSI code page here too, so text written and read back is limited to
+    ''' the same characters.
     ''' </summary>
-    Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal lpFileName As String) As UInteger
-    ''' <summary>
-    ''' In VB.NET every name in one Dim takes the trailing As type, so both of these are String, and
-    ''' the same holds for the grouped declarations below.
-    ''' </summary>
+    Declare Function WritePrivateProfileString Lib "kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As System.Text.StringBuilder, ByVal lpFileName As String) As UInteger
     Dim FceAddonDir, FceAddonPath As String
     ''' <summary>
     ''' Inside this class an unqualified Path means this String field, so file path helpers must be
@@ -29,26 +25,13 @@ Partial Public Class Form1
     ''' </summary>
     Dim PK, Path, Language, Res As String '參數設定
     Dim GameLanguage As Short
-    ''' <summary>
-    ''' Short tops out at 32767. A larger number assigned here throws OverflowException under the
-    ''' default checks.
-    ''' </summary>
     Dim 頭像編號 As Short
-    ''' <summary>
-    ''' Byte holds 0 to 255. With the default overflow checking, assigning a larger or a negative
-    ''' value throws OverflowException instead of wrapping.
-    ''' </summary>
     Dim DeletedRecord, SelectedRecord As Byte
     '列表
 
     '為 Windows Form 設計工具的必要項
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets Handles clauses in this class attach to these controls. Renaming or removing
-    ''' a field breaks every Handles clause that names it. Assigning a different control to the
-    ''' field moves those handlers to the new control.
-    ''' </summary>
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents SSTab1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage0 As System.Windows.Forms.TabPage
