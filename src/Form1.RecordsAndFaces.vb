@@ -443,27 +443,27 @@ Partial Public Class Form1
     End Sub
 
     Public Sub Super()
-        Dim PosData() As Byte
+        Dim PixelData() As Byte
         ' This buffer holds 1,048,576 bytes. The stride of 1,048,600 below is 24 larger than this
         ' read.
-        ReDim PosData(1024 - 1 + 1024 * 1024 - 1024)
+        ReDim PixelData(1024 * 1024 - 1)
         If PK = 1 Then
             FileOpen(1, Res, OpenMode.Binary)
             ' With PK = 1 and ComboBox5 index 2, reading starts at 123308201 + 2097200 =
             ' 125405401.
-            FileGet(1, PosData, 123308201 + 1048600 * ComboBox5.SelectedIndex)
+            FileGet(1, PixelData, 123308201 + 1048600 * ComboBox5.SelectedIndex)
 
         Else
             FileOpen(1, Res, OpenMode.Binary)
-            FileGet(1, PosData, 107481217 + 1048600 * ComboBox5.SelectedIndex)
+            FileGet(1, PixelData, 107481217 + 1048600 * ComboBox5.SelectedIndex)
         End If
 
 
-        Dim superData As New System.IO.MemoryStream(My.Resources.San11Super)
-        Dim superPixels As New System.IO.MemoryStream(PosData)
+        Dim superHeader As New System.IO.MemoryStream(My.Resources.San11Super)
+        Dim superPixels As New System.IO.MemoryStream(PixelData)
         Dim superBitmap As New System.IO.MemoryStream
 
-        superData.WriteTo(superBitmap)
+        superHeader.WriteTo(superBitmap)
         superPixels.WriteTo(superBitmap)
         PictureBox3.Image = Image.FromStream(superBitmap)
         FileClose(1)
