@@ -489,14 +489,12 @@ Partial Public Class Form1
         Dim sFile, sAdd As String
         ' A missing add-on folder, or none before an edition is chosen, leaves the list empty.
         If My.Computer.FileSystem.DirectoryExists(FceAddonDir) Then
+            ' Only the archives directly in FceAddonDir are listed, as a pick opens
+            ' FceAddonDir & name.
             For Each sFile In My.Computer.FileSystem.GetFiles( _
                 FceAddonDir, FileIO.SearchOption.SearchTopLevelOnly, "*.fce")
                 sAdd = My.Computer.FileSystem.GetName(sFile)
-                ' Only the archives directly in FceAddonDir are listed, as a pick opens
-                ' FceAddonDir & name.
-                If System.IO.File.Exists(FceAddonDir & sAdd) Then
-                    AddonList.DropDownItems.Add(sAdd)
-                End If
+                AddonList.DropDownItems.Add(sAdd)
             Next
         End If
     End Sub
